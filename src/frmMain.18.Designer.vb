@@ -1,0 +1,55 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rbnMetodoCorrelativo_DE As RadioButton
+    Friend WithEvents lblH_o_calc As Label
+    Friend WithEvents lblT_o_max As Label
+    Friend WithEvents lblL_o_calc As Label
+    Friend WithEvents rbnMetodoEmpirico_DE As RadioButton
+    Friend WithEvents lblT_o_med As Label
+    Friend WithEvents lblT_o_min As Label
+    Friend WithEvents lblConfT_DE As Label
+    Friend WithEvents lblConfH_DE As Label
+    Friend WithEvents lblTmax As Label
+    Friend WithEvents lblHmax As Label
+    Friend WithEvents lblTmed As Label
+    Friend WithEvents lblHmed As Label
+    Friend WithEvents lblTmin As Label
+    Friend WithEvents rbnMetodoG_DE As RadioButton
+    Friend WithEvents rbnMetodoAestimado_DE As RadioButton
+    Friend WithEvents btnPerfil As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents txtFactPotencia_DE As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents cmbModBaliza_DE As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents Label29 As Label
+    Friend WithEvents lblPerfilDiv_DE As Label
+    Friend WithEvents lblModBaliza_DE As Label
+    Friend WithEvents lblPotencia_DE As Label
+    Friend WithEvents lblAngEscMedio_DE As Label
+    Friend WithEvents lblModeloBoya_DE As Label
+    Friend WithEvents lblReservaFlotabilidad_DE As Label
+    Friend WithEvents lblLH_DE As Label
+    Friend WithEvents cmbConfiabilidadH As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents lblDensidadAire As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents lblDensidadAgua As Label
+    Friend WithEvents Label42 As Label
+    Friend WithEvents Label140 As Label
+    Friend WithEvents Label139 As Label
+    Friend WithEvents Label43 As Label
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents txtCap As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtCac As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtK_i_a As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents lblInerciaAgua As Label
+    Friend WithEvents lblCoefSupcilindricaAgua As Label
+    Friend WithEvents lblCoefSupPlanaAgua As Label
+    Friend WithEvents txtDh As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtP_as As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtDa As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtCS_Expuesto As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtCS_MarAbto As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtCS_Protegido As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtDesviacionTipica As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtFF As Syncfusion.Windows.Forms.Tools.TextBoxExt
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblDesviacionTipica As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Label47 As Label
+    Friend WithEvents txtCrf As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents lblCoefRoturaCadena As Label
+    Friend WithEvents lblCoefReservaFlotabilidad As Label
+    Friend WithEvents txtFactorServicio As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtFactorIluminanciaFondo As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtUmbralLuminancia As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents lblVisibilidadDiseno As Label
+    Friend WithEvents lblUmbralLuminancia As Label
+    Friend WithEvents lblFactorServicio As Label
+    Friend WithEvents lblFactorIluminanciaFondo As Label
+    Friend WithEvents txtCve As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtCvr As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtCvp As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtCvc As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents lblCoefSupCilindricaAire As Label
+    Friend WithEvents lblCoefSupPlanaAire As Label
+    Friend WithEvents lblCoefSupReticuladaAire As Label
+    Friend WithEvents lblCoefSupEsfericaAire As Label
+    Friend WithEvents btnConfigXdefecto As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents txtMargenResonancia As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents lblMargenResonancia As Label
+    Friend WithEvents nudCrc As NumericUpDown
+    Friend WithEvents nudVisibilidadDiseno As NumericUpDown
+    Friend WithEvents lblPw As Label
+    Friend WithEvents lblLw As Label
+    Friend WithEvents lblHs As Label
+    Friend WithEvents lblCondiciones As Label
+    Friend WithEvents lblVw As Label
+    Friend WithEvents lblHs_Significante As Label
+    Friend WithEvents lblVv As Label
+    Friend WithEvents lblUbicacion As Label
+    Friend WithEvents lblID As Label
+    Friend WithEvents lblMarea As Label
+    Friend WithEvents lblCaladoMedio As Label
+    Friend WithEvents lblLatitud As Label
+    Friend WithEvents lblLongitud As Label
+    Friend WithEvents lblFecha As Label
+    Friend WithEvents pboxIntro As PictureBox
+    Friend WithEvents btnXDefecto As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents pboxLogo As PictureBox
+    Friend WithEvents pboxRepososimulacion As PictureBox
+    Friend WithEvents pboxCaso3 As PictureBox
+    Friend WithEvents pboxCaso2 As PictureBox
+    Friend WithEvents pboxCaso4 As PictureBox
+    Friend WithEvents pboxCaso1 As PictureBox
+    Friend WithEvents ChartDisp As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents ChartFRF As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Barra_Menu As MenuStrip
+    Friend WithEvents mnuArchivo As ToolStripMenuItem
+    Friend WithEvents mnuNuevo As ToolStripMenuItem
+End Class
