@@ -15,6 +15,7 @@ Module ModFunciones
     'Cada fichero se compone de numeroCadena + ctrl+I + CadenaTraduccion
     'El Indice "0" de la variable no se usa por lo que hay que partir en el caso del INFORME del indice "1" como la ultima posicion como la actual+1 para que no de problemas
     Public mvarCadenasRecursos() As String
+    Public mvarIdiomaActual As String
 
     ''' <summary>
     ''' One equipment entry. Cantidad is the weight that the loader shows in kg inside TextoEquip.

@@ -575,6 +575,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.pnlMenu)
         Me.Controls.Add(Me.pnlTitulo)
         Me.DoubleBuffered = True
+        Me.KeyPreview = True
         Me.Font = New System.Drawing.Font("Century Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)

@@ -11,7 +11,7 @@ Imports Microsoft.VisualBasic.FileIO
 Partial Public Class frmMain
     Inherits Form
 
-    Private Sub mnuManual_Click(sender As Object, e As EventArgs)
+    Private Sub mnuManual_Click(sender As Object, e As EventArgs) Handles mnuManual.Click
         Try
             Dim rutaManual As String
             ' The first resource string picks the language. If it contains "English", the English
@@ -92,7 +92,7 @@ Partial Public Class frmMain
         frmAcercaDe.ShowDialog()
     End Sub
 
-    Private Sub TabPrincipal_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TabPrincipal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabPrincipal.SelectedIndexChanged
         ' The title is reset only while the simulation panel is enabled and the window caption
         ' does not contain "F5".
         If pnlSimulacion.Enabled And Not Me.Text.Contains("F5") Then
@@ -272,7 +272,7 @@ Partial Public Class frmMain
         nudNumContr.Value = dgvModelosBoya.Item("colUdContr", Indice).Value
         pnlCadenas.Enabled = True
 
-        Habilitar_GroupBox_PorTabs(BoxBoyasinfo.Name)
+        Habilitar_GroupBox_PorTabs(tabCadenas.Name, True)
 
     End Sub
 

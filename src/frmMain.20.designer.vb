@@ -67,4 +67,26 @@ Partial Class frmMain
     Friend WithEvents colPcmn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colPesoContr As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colUdContr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colCcad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colDcmx As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colDcmn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colPam As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colCmr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colCxr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSvc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSvp As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSvr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSve As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSmd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSac As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSap As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colRuta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colCvac As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colG As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colIbG As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colWvac As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mnuManual As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuActualizar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lblAutoSize As System.Windows.Forms.Label
 End Class

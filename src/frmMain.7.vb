@@ -11,6 +11,17 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     Public mvarRutaDatos As String
+    'Ficheros de la familia de boyas y de cadenas elegida
+    Public mvarRutaActualFamiliaBoyas As String
+    Public mvarRutaActualFamiliaCadenas As String
+    '-1 mientras no se haya realizado ninguna simulación
+    Public mvarOpcionDeSimulacion As Integer = -1
+    Public mvarNumAdvertenciasSimulacion As Integer
+    Public mvarNumAdvertenciasSimulacionDinamica As Integer
+    Public mvarNumAdvertenciasSimulacionDinamicaExtendida As Integer
+    'Signo decimal de la cultura actual y el que se sustituye por él al teclear
+    Private mvarSimboloDecimalBueno As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+    Private mvarSimboloDecimalMalo As String
 
 
 #Region "Rutinas Generales Main"
@@ -441,7 +452,7 @@ Partial Public Class frmMain
     ''' An Async Sub fits the event-handler shape. Await returns control to the message loop while
     ''' the application initialises.
     ''' </summary>
-    Private Async Sub frmMain_Load(sender As Object, e As EventArgs)
+    Private Async Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
         Await InicializarAplicacionAsync()
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class frmMain
     ''' Each value is saved only if ComprobarTextoNumero accepts it; otherwise a fixed fallback is
     ''' written, so rejected text never reaches the stored settings.
     ''' </summary>
-    Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         'Guardamos los valores de configuración
         If ComprobarTextoNumero(txtDa.Text) Then SaveSetting_LM("SimCad", "Config", "Da", CorrecionDecimal(txtDa.Text)) Else SaveSetting_LM("SimCad", "Config", "Da", "2")
@@ -59,7 +59,7 @@ Partial Public Class frmMain
 
 
     End Sub
-    Private Sub frmMain_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Any exception from the simulation is caught here and no message is shown.
         Try
             ' F5 is ignored until the simulation panel is enabled, which Inicializar and mnuNuevo
@@ -404,5 +404,132 @@ Partial Public Class frmMain
         End Try
 
     End Sub
+
+#Region "Menú lateral y ventana"
+
+    <Runtime.InteropServices.DllImport("user32.DLL", EntryPoint:="ReleaseCapture")>
+    Private Shared Sub ReleaseCapture()
+    End Sub
+
+    <Runtime.InteropServices.DllImport("user32.DLL", EntryPoint:="SendMessage")>
+    Private Shared Sub SendMessage(ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
+    End Sub
+
+    'Botón del menú lateral marcado ahora
+    Private mvarBotonActivo As Syncfusion.WinForms.Controls.SfButton
+
+    ''' <summary>
+    ''' Marks the chosen side-menu button and unmarks the one marked before.
+    ''' </summary>
+    Private Sub ActivateButton(ByVal Boton As Syncfusion.WinForms.Controls.SfButton)
+        If mvarBotonActivo IsNot Nothing Then
+            mvarBotonActivo.Style.BackColor = Color.White
+            mvarBotonActivo.Style.ForeColor = ModComun.COLOR_AZUL_TELSAREX
+        End If
+        mvarBotonActivo = Boton
+        Boton.Style.BackColor = ModComun.COLOR_AZUL_TELSAREX
+        Boton.Style.ForeColor = Color.White
+    End Sub
+
+    Private Sub Formatear_Botones_Menu()
+        For Each Boton In {btnProyecto, btnBoya, btnFondeo, btnSimulacion, btnDinamica, btnDinamicaExt, btnConfiguracion}
+            Boton.Style.BackColor = Color.White
+            Boton.Style.ForeColor = ModComun.COLOR_AZUL_TELSAREX
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The blue background panel stays behind the side buttons, showing as lines between them.
+    ''' </summary>
+    Private Sub Formatear_PanelFondo()
+        pnlFondoBotonesMain.SendToBack()
+    End Sub
+
+    Private Sub Cargar_ToolTips()
+        Dim Ayudas As New ToolTip(components)
+        Ayudas.SetToolTip(btnProyecto, mvarCadenasRecursos(20))
+        Ayudas.SetToolTip(btnBoya, mvarCadenasRecursos(21))
+        Ayudas.SetToolTip(btnFondeo, mvarCadenasRecursos(22))
+        Ayudas.SetToolTip(btnSimulacion, mvarCadenasRecursos(23))
+        Ayudas.SetToolTip(btnConfiguracion, mvarCadenasRecursos(24))
+        Ayudas.SetToolTip(btnDinamica, mvarCadenasRecursos(405))
+        Ayudas.SetToolTip(btnDinamicaExt, mvarCadenasRecursos(406))
+        Ayudas.SetToolTip(btnCerrar2, mvarCadenasRecursos(7))
+    End Sub
+
+    Private Sub Mostrar_Panel(ByVal Pestanya As TabPage, ByVal Boton As Syncfusion.WinForms.Controls.SfButton)
+        tabPrincipal.SelectedTab = Pestanya
+        ActivateButton(Boton)
+    End Sub
+
+    Friend Sub btnProyecto_Click(sender As Object, e As EventArgs) Handles btnProyecto.Click
+        Mostrar_Panel(tabProyecto, btnProyecto)
+    End Sub
+
+    Friend Sub btnBoya_Click(sender As Object, e As EventArgs) Handles btnBoya.Click
+        Mostrar_Panel(tabBoyas, btnBoya)
+    End Sub
+
+    Friend Sub btnFondeo_Click(sender As Object, e As EventArgs) Handles btnFondeo.Click
+        Mostrar_Panel(tabCadenas, btnFondeo)
+    End Sub
+
+    Private Sub btnSimulacion_Click(sender As Object, e As EventArgs) Handles btnSimulacion.Click
+        Mostrar_Panel(tabSimulacion, btnSimulacion)
+    End Sub
+
+    Friend Sub btnDinamica_Click(sender As Object, e As EventArgs) Handles btnDinamica.Click
+        Mostrar_Panel(tabDinamica, btnDinamica)
+    End Sub
+
+    Friend Sub btnDinamicaExt_Click(sender As Object, e As EventArgs) Handles btnDinamicaExt.Click
+        Mostrar_Panel(tabDinamicaExtendida, btnDinamicaExt)
+    End Sub
+
+    Private Sub btnConfiguracion_Click(sender As Object, e As EventArgs) Handles btnConfiguracion.Click, mnuConfiguracion.Click
+        Mostrar_Panel(tabConfiguracion, btnConfiguracion)
+    End Sub
+
+    Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click, btnCerrar2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnMinimizar_Click(sender As Object, e As EventArgs) Handles btnMinimizar.Click, btnMinimizar2.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub Mover_Ventana_MouseDown(sender As Object, e As MouseEventArgs) Handles lblMovimiento.MouseDown, lblTituloApp.MouseDown, pnlLogoApp.MouseDown, pnlTitulo.MouseDown
+        ' WM_SYSCOMMAND with SC_MOVE plus HTCAPTION drags the borderless window as if by its title
+        ' bar. Capture must be released first, or the control keeps the mouse.
+        ReleaseCapture()
+        SendMessage(Me.Handle, &H112, &HF012, 0)
+    End Sub
+
+    Private Sub mnuIdiomas_Click(sender As Object, e As EventArgs)
+        Carga_Fichero_De_Lenguaje(sender.Text)
+        For Each Idioma As ToolStripMenuItem In mnuIdiomas.DropDownItems
+            Idioma.Checked = Idioma Is sender
+        Next
+        Dim Indice As Integer = cmbTipoMaterial.SelectedIndex
+        cmbTipoMaterial.DataSource = New List(Of String) From {mvarCadenasRecursos(131) & " 3 Kg/m3", mvarCadenasRecursos(132) & " 7.3 Kg/m3", mvarCadenasRecursos(133) & " 7.8 Kg/m3"}
+        cmbTipoMaterial.SelectedIndex = Indice
+    End Sub
+
+    Private Sub mnuRegistrarProducto_Click(sender As Object, e As EventArgs) Handles mnuRegistrarProducto.Click
+        frmRegistro_simple.ShowDialog()
+    End Sub
+
+    Private Sub mnuEliminarRegistro_Click(sender As Object, e As EventArgs) Handles mnuEliminarRegistro.Click
+        If MsgBox(mvarCadenasRecursos(521) & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            SaveSetting("SimCad", "Reg", "key", "")
+            SaveSetting("SimCad", "Reg", "ID", "")
+        End If
+    End Sub
+
+    Private Sub mnuActualizar_Click(sender As Object, e As EventArgs) Handles mnuActualizar.Click
+        Comprobar_Actualizaciones()
+    End Sub
+
+#End Region
 
 End Class
