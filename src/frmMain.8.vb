@@ -575,4 +575,179 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' Inversa de mnuGuardarSimulacion_Click: devuelve a la pantalla un proyecto guardado. Cada
+    ''' sección va entre su etiqueta y su cierre, con un valor por línea en el orden en que se
+    ''' escribió. Los valores se ponen por los mismos caminos que al teclearlos (familia elegida en
+    ''' su combo, modelo pulsado en la tabla...), para que los paneles queden habilitados igual.
+    ''' </summary>
+    Private Sub Procesar_Simulacion_dFichero(ByVal Datos As String)
+
+        Try
+
+            ' Líneas de una sección: lo que hay entre "[nombre]" y "[/nombre]". Si falta una
+            ' sección salta al Catch antes de tocar ningún campo.
+            Dim Seccion As Func(Of String, String()) = Function(Nombre) Split(Split(Split(Datos, "[" & Nombre & "]" & vbNewLine)(1), "[/" & Nombre & "]")(0), vbNewLine)
+
+            Dim P() As String = Seccion("project")
+            Dim B() As String = Seccion("boya")
+            Dim C() As String = Seccion("cadena")
+            Dim S() As String = Seccion("simulacion")
+            Dim Cf() As String = Seccion("configuracion")
+            Dim D() As String = Seccion("dinamica")
+            Dim DE() As String = Seccion("dinamica_extendida")
+
+            '[project]
+            txtUbicacion.Text = P(0)
+            txtFecha.Text = P(1)
+            txtID.Text = P(2)
+            txtLat.Text = P(3)
+            txtLong.Text = P(4)
+            txtMarea.Text = P(5)
+            txtCal.Text = P(6)
+            txt2xH_s_corr.Text = P(7)
+            txtT_o_avg.Text = P(8)
+            txtL_o_avg.Text = P(9)
+            ' las unidades van antes que las velocidades, y el KeyUp rehace las conversiones
+            ' desde la unidad guardada, como al teclearlas
+            lnkUdVelocidad_Vw.Text = P(13)
+            lnkUdVelocidad_Vv.Text = P(14)
+            txtVv.Text = P(10)
+            txtVw.Text = P(11)
+            txtVv_KeyUp(txtVw, Nothing)
+            txtVv_KeyUp(txtVv, Nothing)
+            cmbCondiciones.SelectedIndex = P(12)
+            txtH_s_corr.Text = P(15)
+            ' al salir de los campos del proyecto se habilita el panel de la boya
+            Activar_Pestanya_Boyas(txtUbicacion, Nothing)
+
+            ' La configuración va antes de la simulación, que la usa
+            '[configuracion]
+            txtDa.Text = Cf(0)
+            txtP_as.Text = Cf(1)
+            txtCvc.Text = Cf(2)
+            txtCvp.Text = Cf(3)
+            txtCvr.Text = Cf(4)
+            txtCve.Text = Cf(5)
+            txtCac.Text = Cf(6)
+            txtCap.Text = Cf(7)
+            nudCrc.Value = Cf(8)
+            txtCrf.Text = Cf(9)
+            txtCS_Protegido.Text = Cf(10)
+            txtCS_MarAbto.Text = Cf(11)
+            txtCS_Expuesto.Text = Cf(12)
+            txtDh.Text = Cf(13)
+            txtFF.Text = Cf(14)
+            nudVisibilidadDiseno.Value = Cf(15)
+            txtFactorServicio.Text = Cf(16)
+            txtFactorIluminanciaFondo.Text = Cf(17)
+            txtK_i_a.Text = Cf(18)
+            txtUmbralLuminancia.Text = Cf(19)
+            txtMargenResonancia.Text = Cf(20)
+            txtDesviacionTipica.Text = Cf(21)
+
+            '[boya]
+            ' el manejador del combo carga los modelos de la familia (y el equipamiento del
+            ' fichero); se pulsa el modelo guardado en la tabla y después se ponen los valores
+            ' guardados, que el usuario pudo cambiar
+            cmbFamiliaBoya.SelectedItem = B(0)
+            Dim Fila As Integer = ModeloBoya_YaExisteEn_dgvModelosBoya(B(1))
+            If Fila > 0 Then
+                dgvModelosBoya.CurrentCell = dgvModelosBoya.Item(0, Fila - 1)
+                dgvModelosBoya_Click(dgvModelosBoya, Nothing)
+            End If
+
+            txtMd.Text = B(1)
+            txtD_f.Text = B(2)
+            txtHf.Text = B(3)
+            txtPt.Text = B(4)
+            txtDaa.Text = B(5)
+            txtPcmx.Text = B(6)
+            txtPcmn.Text = B(7)
+            txtCcad.Text = B(8)
+            txtDcmx.Text = B(9)
+            txtDcmn.Text = B(10)
+            ' B(11) repite txtPcmn
+            txtPam.Text = B(12)
+            txtCmr.Text = B(13)
+            txtCxr.Text = B(14)
+            txtSvc.Text = B(15)
+            txtSvp.Text = B(16)
+            txtSvr.Text = B(17)
+            txtSve.Text = B(18)
+            txtSmd.Text = B(19)
+            txtSac.Text = B(20)
+            txtSap.Text = B(21)
+            ' límites del contrapeso desde sus campos, como al salir de ellos
+            Actualizar_ContrapesosInstalados(txtPcmx, Nothing)
+            nudPc.Value = B(22)
+            txtImgBoya.Text = B(23)
+            ' número y peso unitario antes que los totales que se calculan con ellos
+            nudNumContr.Value = B(27)
+            txtPesoContr.Text = B(28)
+            txtContr.Text = B(24)
+            txtC_vac.Text = B(29)
+            txtG_m.Text = B(30)
+            txtI_b_G.Text = B(31)
+            txtW_vac.Text = B(32)
+            Procesar_Equipamiento_dFicheroSimulacion(B(33))
+            txtEquip.Text = B(25)
+            txtM_t.Text = B(26)
+
+            '[cadena]
+            cmbFamiliaCadenas.SelectedItem = C(0)
+            ' en la tabla Tt va antes que Tr; en el fichero, al revés
+            Fila = Cadena_YaExisteEn_dgvModelosCadena(Join({C(0), C(1), C(2), C(3), C(4), C(5), C(7), C(6)}, vbTab))
+            If Fila > 0 Then
+                dgvModelosCadena.CurrentCell = dgvModelosCadena.Item(0, Fila - 1)
+                dgvModelosCadena_Click(dgvModelosCadena, Nothing)
+            End If
+
+            txtD.Text = C(1)
+            txtLe.Text = C(2)
+            txtB.Text = C(3)
+            txtWm.Text = C(4)
+            txtGr.Text = C(5)
+            txtTr.Text = C(6)
+            txtTt.Text = C(7)
+            txtImgCadena.Text = C(8)
+            cmbTipoMaterial.SelectedItem = C(9)
+
+            '[simulacion]
+            ' se simula como al teclear la longitud o marcar el cálculo automático; eso habilita
+            ' los paneles de dinámica según la licencia y deja sus datos por defecto
+            txtLongitudCadena.Text = S(0)
+            chkCalculoLongitudAutomatico.Checked = (S(1) = "1")
+            Realizar_Simulacion()
+
+            ' Las líneas de la dinámica y de la dinámica extendida sólo están si la licencia con
+            ' la que se guardó las escribía
+            '[dinamica]
+            If D.Length > 4 Then
+                rbnMetodoAestimado_D.Checked = D(0)
+                rbnMetodoG_D.Checked = D(1)
+                rbnMetodoEmpirico_D.Checked = D(2)
+                rbnMetodoCorrelativo_D.Checked = D(3)
+            End If
+
+            '[dinamica_extendida]
+            If DE.Length > 9 Then
+                cmbModBaliza_DE.SelectedItem = DE(0)
+                txtFactPotencia_DE.Text = DE(1)
+                rbnMetodoAestimado_DE.Checked = DE(2)
+                rbnMetodoG_DE.Checked = DE(3)
+                cmbConfiabilidadT.SelectedItem = DE(4)
+                cmbConfiabilidadH.SelectedItem = DE(5)
+                rbnMetodoEmpirico_DE.Checked = DE(6)
+                rbnMetodoCorrelativo_DE.Checked = DE(7)
+                txtDistReq_DE.Text = DE(8)
+            End If
+
+        Catch ex As Exception
+            ' un fichero sin las secciones o las líneas que escribe el guardado
+            MsgBox(mvarCadenasRecursos(163), MsgBoxStyle.Exclamation)
+        End Try
+
+    End Sub
+
 End Class
