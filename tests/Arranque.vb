@@ -1,0 +1,48 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program behind its licence check, as a test must: the default frmMain of the
+''' current thread (the one the modules use) is created without being shown, the language file is
+''' loaded and Inicializar runs on a data folder of the test's own; then the lists that the start
+''' fills after the check are filled the same way. The licence check itself never runs here.
+''' </summary>
+Public Module Arranque
+
+    <ThreadStatic> Private mvarPrincipal As frmMain
+
+    Public Function Principal() As frmMain
+        ' My.Forms keeps one default instance per thread.
+        Dim f As frmMain = My.MyProject.Forms.frmMain
+        If f Is mvarPrincipal Then Return f
+
+        Dim Carpeta As String = Path.Combine(Path.GetTempPath(), "simcad-pruebas-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Carpeta, "Data", "eqp"))
+        File.WriteAllText(Path.Combine(Carpeta, "Data", "eqp", "equipamiento.eqp"),
+                          "[Luces]" & vbCrLf & "Linterna" & vbTab & "12.5" & vbCrLf & "Radar" & vbTab & "3" & vbCrLf & "Lastre" & vbTab & "0" & vbCrLf)
+        f.mvarRutaDatos = Carpeta
+        Llamar(f, "Simbolo_Decimal")
+        ReDim mvarCadenasRecursos(0)
+        Carga_Fichero_De_Lenguaje(GetSetting_LM("SimCad", "Config", "Leng", "Español"))
+        Llamar(f, "Inicializar")
+
+        ' Lo que el arranque rellena tras la comprobación de licencia
+        f.cmbCondiciones.DataSource = New List(Of String) From {mvarCadenasRecursos(40), mvarCadenasRecursos(41), mvarCadenasRecursos(42)}
+        f.cmbCondiciones.SelectedIndex = 0
+        f.cmbMoneda.DataSource = New List(Of String) From {"€", "$"}
+        f.cmbTipoMaterial.DataSource = New List(Of String) From {mvarCadenasRecursos(131) & " 3 Kg/m3", mvarCadenasRecursos(132) & " 7.3 Kg/m3", mvarCadenasRecursos(133) & " 7.8 Kg/m3"}
+        f.cmbConfiabilidadT.DataSource = New List(Of String) From {"65 %", "85 %", "99 %"}
+        f.cmbConfiabilidadH.DataSource = New List(Of String) From {"0 %", "90 %", "99 %", "100 %"}
+        mvarPrincipal = f
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Calls a member of the program that it keeps private.
+    ''' </summary>
+    Public Function Llamar(Objeto As Object, Metodo As String, ParamArray Argumentos() As Object) As Object
+        Return Objeto.GetType().GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(Objeto, Argumentos)
+    End Function
+
+End Module
