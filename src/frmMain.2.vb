@@ -127,7 +127,7 @@ Partial Public Class frmMain
 
                 ' The trailing backslash is kept so the file name can be appended later. For
                 ' example, "C:\d\data\cfb\X\X.cbm" becomes "C:\d\data\cfb\X\".
-                mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf("\") + 1).ToString
+                mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString
                 mvarRutaActualFamiliaBoyas = mvarRuta
                 mvarNumModelos += 1
             Next
@@ -480,7 +480,7 @@ Partial Public Class frmMain
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, cmbFamiliaBoya.SelectedItem & ".cbm")
                 ' Unlike the load path, this has no trailing backslash, because it names the
                 ' family folder itself.
-                mvarArchivo = foundFile.Substring(0, foundFile.LastIndexOf("\")).ToString()
+                mvarArchivo = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar)).ToString()
 
                 If MsgBox(mvarCadenasRecursos(175) & vbCrLf & mvarArchivo & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 

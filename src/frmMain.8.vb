@@ -132,7 +132,7 @@ Partial Public Class frmMain
             'muestra en listview los nombres de familias de boya dinámica
             'que hay almacenadas en el directorio de datos
             Dim lstFamiliaBoyaDinamica As New List(Of String)
-            Dim ListadoFicherosBoyaDinamica() = ExtraerNombresArchivos(mvarRutaDatos & "\Data\pdd\", "*.pdd", False)
+            Dim ListadoFicherosBoyaDinamica() = ExtraerNombresArchivos(mvarRutaDatos & "\data\pdd\", "*.pdd", False)
             If ListadoFicherosBoyaDinamica Is Nothing Then
                 ' The message appears only for PRO, but the folder below is created for every
                 ' licence so that it exists later.
@@ -141,8 +141,8 @@ Partial Public Class frmMain
                 End If
 
                 ' accedemos al siguiente directorio, puede que aún no esté creado
-                If Not IO.Directory.Exists(mvarRutaDatos & "\Data\pdd\") Then
-                    IO.Directory.CreateDirectory(mvarRutaDatos & "\Data\pdd\")
+                If Not IO.Directory.Exists(mvarRutaDatos & "\data\pdd\") Then
+                    IO.Directory.CreateDirectory(mvarRutaDatos & "\data\pdd\")
                 End If
 
             Else

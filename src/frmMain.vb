@@ -136,12 +136,10 @@ Partial Public Class frmMain
 
             ' A Nothing result means the equipment file was not found. The folder is then created,
             ' but no equipment is loaded in this run.
-            If ExtraerNombresArchivos(mvarRutaDatos & "\Data\eqp\", "equipamiento.eqp", False) Is Nothing Then
+            If ExtraerNombresArchivos(mvarRutaDatos & "\data\eqp\", "equipamiento.eqp", False) Is Nothing Then
                 MsgBox(mvarCadenasRecursos(450), MsgBoxStyle.Information, "SIMCAD") 'Equipamiento.eqp no Ubicado"
-                If Not Directory.Exists(mvarRutaDatos & "\Data\eqp\") Then Directory.CreateDirectory(mvarRutaDatos & "\Data\eqp\")
+                If Not Directory.Exists(mvarRutaDatos & "\data\eqp\") Then Directory.CreateDirectory(mvarRutaDatos & "\data\eqp\")
             Else
-                ' Windows paths ignore case, so "\data\" here names the same folder as the
-                ' "\Data\" that was checked for the file.
                 o = Abrir_Leer_Fichero(mvarRutaDatos & "\data\eqp\equipamiento.eqp", True)
                 L1 = Split(o, vbNewLine)
                 If L1.Length = 0 Then

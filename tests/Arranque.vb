@@ -1,7 +1,5 @@
 Imports System.Reflection
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Starts the program behind its licence check, as a test must: the default frmMain of the
 ''' current thread (the one the modules use) is created without being shown, the language file is
@@ -14,12 +12,12 @@ Public Module Arranque
 
     Public Function Principal() As frmMain
         ' My.Forms keeps one default instance per thread.
-        Dim f As frmMain = My.MyProject.Forms.frmMain
+        Dim f As frmMain = Global.simcad.My.MyProject.Forms.frmMain
         If f Is mvarPrincipal Then Return f
 
         Dim Carpeta As String = Path.Combine(Path.GetTempPath(), "simcad-pruebas-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Path.Combine(Carpeta, "Data", "eqp"))
-        File.WriteAllText(Path.Combine(Carpeta, "Data", "eqp", "equipamiento.eqp"),
+        Directory.CreateDirectory(Path.Combine(Carpeta, "data", "eqp"))
+        File.WriteAllText(Path.Combine(Carpeta, "data", "eqp", "equipamiento.eqp"),
                           "[Luces]" & vbCrLf & "Linterna" & vbTab & "12.5" & vbCrLf & "Radar" & vbTab & "3" & vbCrLf & "Lastre" & vbTab & "0" & vbCrLf)
         f.mvarRutaDatos = Carpeta
         Llamar(f, "Simbolo_Decimal")

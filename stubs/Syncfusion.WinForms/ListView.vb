@@ -102,6 +102,17 @@ Namespace Syncfusion.WinForms.ListView
             End Set
         End Property
 
+        ' The start sets SelectedIndex on combos whose lists it fills later: an index with no item
+        ' behind it selects nothing.
+        Public Overrides Property SelectedIndex As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(value As Integer)
+                If value < Items.Count Then MyBase.SelectedIndex = value
+            End Set
+        End Property
+
         Public Overrides Property Text As String
             Get
                 Return MyBase.Text
