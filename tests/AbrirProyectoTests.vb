@@ -27,13 +27,13 @@ Public Class AbrirProyectoTests
     ' celda), y en sus combos como al arrancar
     Private Sub Familias(f As frmMain)
         For Each Familia In {"Costeras", "Puerto"}
-            Directory.CreateDirectory(Path.Combine(f.mvarRutaDatos, "Data", "cfb", Familia))
-            File.WriteAllText(Path.Combine(f.mvarRutaDatos, "Data", "cfb", Familia, Familia & ".cbm"),
+            Directory.CreateDirectory(Path.Combine(f.mvarRutaDatos, "data", "cfb", Familia))
+            File.WriteAllText(Path.Combine(f.mvarRutaDatos, "data", "cfb", Familia, Familia & ".cbm"),
                               Familia & vbTab & "BP-1200" & vbTab & String.Join(vbTab, Enumerable.Repeat("1", 26)) & vbTab & vbCrLf)
         Next
         For Each Familia In {"Grado2", "Grado3"}
-            Directory.CreateDirectory(Path.Combine(f.mvarRutaDatos, "Data", "cfc", Familia))
-            File.WriteAllText(Path.Combine(f.mvarRutaDatos, "Data", "cfc", Familia, Familia & ".cfc"),
+            Directory.CreateDirectory(Path.Combine(f.mvarRutaDatos, "data", "cfc", Familia))
+            File.WriteAllText(Path.Combine(f.mvarRutaDatos, "data", "cfc", Familia, Familia & ".cfc"),
                               Familia & vbTab & "22" & vbTab & "88" & vbTab & "75" & vbTab & "10.7" & vbTab & "3" & vbTab & "28000" & vbTab & "40000" & vbTab & vbCrLf)
         Next
         f.cmbFamiliaBoya.DataSource = ExtraerNombresArchivos(f.mvarRutaDatos, "*.cbm", True).ToList()
