@@ -197,6 +197,8 @@ Partial Public Class frmMain
                     ' outer handler reports it, and the rows added so far stay. Commas in field 21
                     ' become dots, so "1,5" becomes "1.5".
                     mvarElem(21) = mvarElem(21).Replace(",", ".")
+                    ' The save ends each row with a tab: the empty field after it has no column.
+                    ReDim Preserve mvarElem(dgvModelosBoya.ColumnCount - 1)
                     ' Fields are placed into grid columns by position. The column order in the
                     ' .cbm file must therefore match the column order of dgvModelosBoya.
                     dgvModelosBoya.Rows.Add((mvarElem))

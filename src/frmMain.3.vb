@@ -253,6 +253,7 @@ Partial Public Class frmMain
                 If mvarSplit.Length < 2 Then
                     Exit For
                 End If
+                ReDim Preserve mvarSplit(dgvModelosCadena.ColumnCount - 1)
                 dgvModelosCadena.Rows.Add(mvarSplit)
             Next
             ' The family picture is named after the family. If it is missing, the shared default

@@ -4,8 +4,8 @@ Imports Syncfusion.Windows.Forms.Tools
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private mvarConvVelocidad_Vv() As String
-    Private mvarConvVelocidad_Vw() As String
+    Private mvarConvVelocidad_Vv(3) As String
+    Private mvarConvVelocidad_Vw(3) As String
 
 
     'Vectores de datos para las graficas

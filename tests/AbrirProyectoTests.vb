@@ -43,27 +43,8 @@ Public Class AbrirProyectoTests
     ' Archivo > Abrir eligiendo el fichero en el diálogo (con su botón de aceptar, como el usuario)
     ' y aceptando los mensajes, cuyos textos devuelve
     Private Function Abrir(f As frmMain, Fichero As String) As List(Of String)
-        Dim Mensajes As New List(Of String)
         f.ofdAbrirFichero.FileName = Fichero
-        Dim Reloj As New Timer With {.Interval = 50}
-        AddHandler Reloj.Tick, Sub()
-                                   For Each Dialogo As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToArray()
-                                       Dim Texto = Dialogo.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                       If Texto Is Nothing Then
-                                           CType(Dialogo.AcceptButton, Button).PerformClick()
-                                       Else
-                                           Mensajes.Add(Texto.GetValue(Dialogo))
-                                           Dialogo.DialogResult = DialogResult.OK
-                                       End If
-                                   Next
-                               End Sub
-        Reloj.Start()
-        Try
-            Llamar(f, "mnuAbrirSimulacion_Click", f.mnuAbrirSimulacion, EventArgs.Empty)
-        Finally
-            Reloj.Dispose()
-        End Try
-        Return Mensajes
+        Return Dialogos.Responder(Sub() Llamar(f, "mnuAbrirSimulacion_Click", f.mnuAbrirSimulacion, EventArgs.Empty)).Mensajes
     End Function
 
     <Fact>

@@ -8,12 +8,14 @@ Imports System.Reflection
 ''' </summary>
 Public Module Arranque
 
-    <ThreadStatic> Private mvarPrincipal As frmMain
-
+    ''' <summary>
+    ''' A new default frmMain for each test: My.Forms keeps one per thread, and what a test leaves
+    ''' in it must not reach the next.
+    ''' </summary>
     Public Function Principal() As frmMain
-        ' My.Forms keeps one default instance per thread.
+        Global.simcad.My.MyProject.Forms.frmMain = Nothing
         Dim f As frmMain = Global.simcad.My.MyProject.Forms.frmMain
-        If f Is mvarPrincipal Then Return f
+        TIPO_LICENCIA = 0
 
         Dim Carpeta As String = Path.Combine(Path.GetTempPath(), "simcad-pruebas-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Carpeta, "data", "eqp"))
@@ -32,7 +34,6 @@ Public Module Arranque
         f.cmbTipoMaterial.DataSource = New List(Of String) From {mvarCadenasRecursos(131) & " 3 Kg/m3", mvarCadenasRecursos(132) & " 7.3 Kg/m3", mvarCadenasRecursos(133) & " 7.8 Kg/m3"}
         f.cmbConfiabilidadT.DataSource = New List(Of String) From {"65 %", "85 %", "99 %"}
         f.cmbConfiabilidadH.DataSource = New List(Of String) From {"0 %", "90 %", "99 %", "100 %"}
-        mvarPrincipal = f
         Return f
     End Function
 

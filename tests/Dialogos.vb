@@ -1,7 +1,8 @@
 ''' <summary>
-''' Answers the modal dialogs (message boxes, input boxes) that the program opens while a test
-''' runs, and keeps the texts of its message boxes. Each dialog takes the next answer: a
-''' DialogResult, or a String typed into an input box; with no answers left it is accepted.
+''' Answers the modal dialogs that the program opens while a test runs, and keeps the texts of
+''' its message boxes. Each dialog takes the next answer: a DialogResult, or a String typed into
+''' the dialog's text box before it is accepted; with no answers left, a message box gets OK and
+''' any other dialog (input box, file dialog) is accepted as it stands.
 ''' </summary>
 Public Class Dialogos
 
@@ -14,13 +15,16 @@ Public Class Dialogos
         AddHandler Reloj.Tick, Sub()
                                    For Each Dialogo As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToArray()
                                        Dim Texto = Dialogo.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                       If Texto IsNot Nothing Then Resultado.Mensajes.Add(Texto.GetValue(Dialogo))
-                                       Dim Respuesta As Object = If(Pendientes.Count > 0, Pendientes.Dequeue(), DialogResult.OK)
-                                       If TypeOf Respuesta Is String Then
-                                           Dialogo.Controls.OfType(Of TextBox)().First().Text = Respuesta
-                                           Respuesta = DialogResult.OK
+                                       Dim Respuesta As Object = If(Pendientes.Count > 0, Pendientes.Dequeue(), Nothing)
+                                       If Texto IsNot Nothing Then
+                                           Resultado.Mensajes.Add(Texto.GetValue(Dialogo))
+                                           Dialogo.DialogResult = If(Respuesta, DialogResult.OK)
+                                       ElseIf TypeOf Respuesta Is DialogResult Then
+                                           Dialogo.DialogResult = Respuesta
+                                       Else
+                                           If Respuesta IsNot Nothing Then Dialogo.Controls.OfType(Of TextBox)().First().Text = Respuesta
+                                           CType(Dialogo.AcceptButton, Button).PerformClick()
                                        End If
-                                       Dialogo.DialogResult = Respuesta
                                    Next
                                End Sub
         Reloj.Start()
