@@ -866,9 +866,9 @@ Module Mod_Calculos
                         Case "km/h", "kph", mvarCadenasRecursos(392)
                             mVelocidad = Velocidad
                         Case "mi/h", "mph", mvarCadenasRecursos(393)
-                            mVelocidad = Convert.ToDecimal(Velocidad * 0.621371)
+                            mVelocidad = Convert.ToDecimal(Velocidad * 1.60934)
                         Case "nudos", "kn", "kt", "n", mvarCadenasRecursos(394)
-                            mVelocidad = Convert.ToDecimal(Velocidad * 0.539957)
+                            mVelocidad = Convert.ToDecimal(Velocidad * 1.852)
                         Case Else
                             mVelocidad = 0
                     End Select
@@ -882,7 +882,7 @@ Module Mod_Calculos
                         Case "mi/h", "mph", mvarCadenasRecursos(393)
                             mVelocidad = Velocidad
                         Case "nudos", "kn", "kt", "n", mvarCadenasRecursos(394)
-                            mVelocidad = Convert.ToDecimal(Velocidad * 0.868976)
+                            mVelocidad = Convert.ToDecimal(Velocidad * 1.15078)
                         Case Else
                             mVelocidad = 0
                     End Select
@@ -892,7 +892,7 @@ Module Mod_Calculos
                         Case "m/s", mvarCadenasRecursos(391)
                             mVelocidad = Convert.ToDecimal(Velocidad / 0.514444)
                         Case "km/h", "kph", mvarCadenasRecursos(392)
-                            mVelocidad = Convert.ToDecimal(Velocidad * 1.852)
+                            mVelocidad = Convert.ToDecimal(Velocidad * 0.539957)
                         Case "mi/h", "mph", mvarCadenasRecursos(393)
                             mVelocidad = Convert.ToDecimal(Velocidad / 1.15078)
                         Case "nudos", "kn", "kt", "n", mvarCadenasRecursos(394)
