@@ -29,7 +29,7 @@ Partial Public Class frmMain
             End If
             'creamos la linea del objeto a insertar
             mvarLineaBoya = cmbFamiliaBoya.SelectedItem & vbTab & txtMd.Text & vbTab & txtD_f.Text & vbTab & txtHf.Text & vbTab & txtPt.Text _
-                        & vbTab & txtDaa.Text & vbTab & txtPcmx.Text & vbTab & txtPcmn.Text & vbTab & txtCcad.Text _
+                        & vbTab & txtDaa.Text & vbTab & txtPcmx.Text & vbTab & txtPcmn.Text & vbTab & txtPesoContr.Text & vbTab & nudNumContr.Value & vbTab & txtCcad.Text _
                         & vbTab & txtDcmx.Text & vbTab & txtDcmn.Text & vbTab & txtPam.Text & vbTab & txtCmr.Text & vbTab & txtCxr.Text & vbTab _
                         & txtSvc.Text & vbTab & txtSvp.Text & vbTab & txtSvr.Text & vbTab & txtSve.Text & vbTab & txtSmd.Text & vbTab & txtSac.Text & vbTab & txtSap.Text
 
@@ -88,10 +88,10 @@ Partial Public Class frmMain
 
             End If
 
-            ' The image name comes after those 21 fields, followed by five more values, so any new
+            ' The image name comes after those 23 fields, followed by four more values, so any new
             ' column must keep this order in the grid.
             mvarLineaBoya &= vbTab & mvarImagenBoya
-            mvarLineaBoya &= vbTab & txtC_vac.Text & vbTab & txtG_m.Text & vbTab & txtI_b_G.Text & vbTab & txtW_vac.Text & vbTab & txtPesoContr.Text
+            mvarLineaBoya &= vbTab & txtC_vac.Text & vbTab & txtG_m.Text & vbTab & txtI_b_G.Text & vbTab & txtW_vac.Text
 
 
 
