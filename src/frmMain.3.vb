@@ -365,7 +365,7 @@ Partial Public Class frmMain
             ' after the family.
             Directory.CreateDirectory(mvarRutaDatos & "\data\cfc\" & mvarFamiliaNueva)
             mvarRutaActualFamiliaCadenas = mvarRutaDatos & "\data\cfc\" & mvarFamiliaNueva & "\"
-            System.IO.File.Create(mvarRutaActualFamiliaCadenas & mvarFamiliaNueva & ".cfc")
+            System.IO.File.Create(mvarRutaActualFamiliaCadenas & mvarFamiliaNueva & ".cfc").Close()
 
             Dim mvarImagenCadena As String = ""
             'Copiamos el default.jpg
