@@ -22,7 +22,8 @@ Public Class Dialogos
                                        ElseIf TypeOf Respuesta Is DialogResult Then
                                            Dialogo.DialogResult = Respuesta
                                        Else
-                                           If Respuesta IsNot Nothing Then Dialogo.Controls.OfType(Of TextBox)().First().Text = Respuesta
+                                           ' Mono's file dialog takes the name in its one editable combo, not a text box
+                                           If Respuesta IsNot Nothing Then Dialogo.Controls.Cast(Of Control)().First(Function(x) TypeOf x Is TextBox OrElse TypeOf x Is ComboBox AndAlso CType(x, ComboBox).DropDownStyle = ComboBoxStyle.DropDown).Text = Respuesta
                                            CType(Dialogo.AcceptButton, Button).PerformClick()
                                        End If
                                    Next
