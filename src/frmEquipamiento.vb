@@ -53,7 +53,7 @@ Public Class frmEquipamiento
         If IsNothing(mvarEquipamiento(lstSecciones.SelectedIndex).Equipamiento) Then Exit Sub
 
         For Each Equip In mvarEquipamiento(lstSecciones.SelectedIndex).Equipamiento
-            clbEquipamiento.Items.Add(Equip.TextoEquip, Equip.Selected)
+            clbEquipamiento.SetItemChecked(clbEquipamiento.Items.Add(Equip.TextoEquip), Equip.Selected)
         Next
 
     End Sub
@@ -134,14 +134,15 @@ Public Class frmEquipamiento
 
         frmMain.txtEquip.Text = Suma
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
-    ' Cancelar: vuelve el equipamiento que había al abrir
+    ' Cancelar: vuelve el equipamiento que había al abrir. Close y no Dispose: tras Dispose Mono deja
+    ' deshabilitada la ventana principal; cerrado, el diálogo vuelve a pasar por Load al mostrarse.
     Private Sub BtnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         mvarEquipamiento = mvarCopiaEquipamiento
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 End Class

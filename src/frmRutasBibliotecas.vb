@@ -44,7 +44,7 @@ Public Class frmRutasBibliotecas
             frmMain.InicializarPanelBoyas()
             frmMain.InicializarPanelCadenas()
 
-            Me.Dispose()
+            Me.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -57,8 +57,9 @@ Public Class frmRutasBibliotecas
         Combo.SelectedIndex = -1
     End Sub
 
+    ' Close y no Dispose: tras Dispose Mono deja deshabilitada la ventana principal.
     Private Sub BtnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 End Class
