@@ -21,7 +21,11 @@ Public Class ValidateLicenseResponse
 End Class
 
 Public Class HeimdallValidator
-    Private Const VALIDATE_URL As String = "https://license-server.example/api/v1/licenses/validate"
+    Private Shared ReadOnly Property VALIDATE_URL As String
+        Get
+            Return My.Settings.UrlServidorLicencias
+        End Get
+    End Property
 
     Public Shared Async Function ValidateLicenseAsync(jwtToken As String) As Task(Of ValidateLicenseResponse)
         Using client As New HttpClient()

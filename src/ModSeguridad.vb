@@ -929,7 +929,7 @@ Module ModSeguridad
     End Function
 
     Public Function ObtenerFechaInternet() As DateTime
-        Dim request As HttpWebRequest = CType(WebRequest.Create("https://www.clock.example"), HttpWebRequest)
+        Dim request As HttpWebRequest = CType(WebRequest.Create(My.Settings.UrlFechaInternet), HttpWebRequest)
 
         request.Method = "HEAD"
 

@@ -433,7 +433,7 @@ Partial Public Class frmMain
                 Exit Sub
             End If
 
-            respuesta = BuscarActualizaciones("https://updates.example/SIMCAD/ESTABLE/" & "simcad.log", CTE_VERSION, True)
+            respuesta = BuscarActualizaciones(My.Settings.UrlActualizaciones & "ESTABLE/" & "simcad.log", CTE_VERSION, True)
 
             If respuesta = "VERSION_ACTUALIZADA_OK" Or respuesta = "ERROR_CHANGELOG" Then
 
