@@ -29,40 +29,31 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("https://license-server.example/api/v1/licenses/validate")>
-        Public Property UrlServidorLicencias() As String
+        Public ReadOnly Property UrlServidorLicencias() As String
             Get
                 Return CType(Me("UrlServidorLicencias"), String)
             End Get
-            Set
-                Me("UrlServidorLicencias") = Value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/SIMCAD/")>
-        Public Property UrlActualizaciones() As String
+        Public ReadOnly Property UrlActualizaciones() As String
             Get
                 Return CType(Me("UrlActualizaciones"), String)
             End Get
-            Set
-                Me("UrlActualizaciones") = Value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("https://www.clock.example")>
-        Public Property UrlFechaInternet() As String
+        Public ReadOnly Property UrlFechaInternet() As String
             Get
                 Return CType(Me("UrlFechaInternet"), String)
             End Get
-            Set
-                Me("UrlFechaInternet") = Value
-            End Set
         End Property
     End Class
 End Namespace
