@@ -127,7 +127,7 @@ Partial Public Class frmMain
 
                 ' The trailing backslash is kept so the file name can be appended later. For
                 ' example, "C:\d\data\cfb\X\X.cbm" becomes "C:\d\data\cfb\X\".
-                mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf("\") + 1).ToString
+                mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString
                 mvarRutaActualFamiliaBoyas = mvarRuta
                 mvarNumModelos += 1
             Next
@@ -197,6 +197,8 @@ Partial Public Class frmMain
                     ' outer handler reports it, and the rows added so far stay. Commas in field 21
                     ' become dots, so "1,5" becomes "1.5".
                     mvarElem(21) = mvarElem(21).Replace(",", ".")
+                    ' The save ends each row with a tab: the empty field after it has no column.
+                    ReDim Preserve mvarElem(dgvModelosBoya.ColumnCount - 1)
                     ' Fields are placed into grid columns by position. The column order in the
                     ' .cbm file must therefore match the column order of dgvModelosBoya.
                     dgvModelosBoya.Rows.Add((mvarElem))
@@ -480,7 +482,7 @@ Partial Public Class frmMain
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, cmbFamiliaBoya.SelectedItem & ".cbm")
                 ' Unlike the load path, this has no trailing backslash, because it names the
                 ' family folder itself.
-                mvarArchivo = foundFile.Substring(0, foundFile.LastIndexOf("\")).ToString()
+                mvarArchivo = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar)).ToString()
 
                 If MsgBox(mvarCadenasRecursos(175) & vbCrLf & mvarArchivo & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
