@@ -422,11 +422,15 @@ Partial Public Class frmMain
     Private Sub ActivateButton(ByVal Boton As Syncfusion.WinForms.Controls.SfButton)
         If mvarBotonActivo IsNot Nothing Then
             mvarBotonActivo.Style.BackColor = Color.White
+            mvarBotonActivo.Style.FocusedBackColor = Color.White
             mvarBotonActivo.Style.ForeColor = ModComun.COLOR_AZUL_TELSAREX
+            mvarBotonActivo.Style.FocusedForeColor = ModComun.COLOR_AZUL_TELSAREX
         End If
         mvarBotonActivo = Boton
         Boton.Style.BackColor = ModComun.COLOR_AZUL_TELSAREX
+        Boton.Style.FocusedBackColor = ModComun.COLOR_AZUL_TELSAREX
         Boton.Style.ForeColor = Color.White
+        Boton.Style.FocusedForeColor = Color.White
     End Sub
 
     Private Sub Formatear_Botones_Menu()
