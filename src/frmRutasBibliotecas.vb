@@ -40,7 +40,7 @@ Public Class frmRutasBibliotecas
 
             Cargar_Lista(frmMain.cmbFamiliaBoya, ExtraerNombresArchivos(txtRuta.Text, "*.cbm", True))
             Cargar_Lista(frmMain.cmbFamiliaCadenas, ExtraerNombresArchivos(txtRuta.Text, "*.cfc", True))
-            Cargar_Lista(frmMain.cmbModBaliza_DE, ExtraerNombresArchivos(txtRuta.Text & "\Data\pdd\", "*.pdd", False))
+            Cargar_Lista(frmMain.cmbModBaliza_DE, ExtraerNombresArchivos(txtRuta.Text & "\data\pdd\", "*.pdd", False))
             frmMain.InicializarPanelBoyas()
             frmMain.InicializarPanelCadenas()
 

@@ -52,7 +52,6 @@ Public Class DialogosTests
         Dim AjustesAntes() As Byte = If(File.Exists(Ajustes), File.ReadAllBytes(Ajustes), Nothing)
         Dim RutaAntes As String = f.mvarRutaDatos
         Dim Carpeta As String = Path.Combine(Path.GetTempPath(), "simcad-ruta-" & Guid.NewGuid().ToString("N"))
-        ' "data" en minúsculas, como lo lee InicializarPanelBoyas
         Directory.CreateDirectory(Path.Combine(Carpeta, "data", "eqp"))
         Directory.CreateDirectory(Path.Combine(Carpeta, "data", "cfb", "Nueva"))
         File.WriteAllText(Path.Combine(Carpeta, "data", "eqp", "equipamiento.eqp"), "[Tope]" & vbCrLf & "Marca" & vbTab & "8" & vbCrLf)
