@@ -18,6 +18,151 @@ Partial Public Class frmMain
 
 #Region "Métodos Dinámicos Auxiliares"
 
+    ''' <summary>
+    ''' Carga el perfil de divergencia de la baliza elegida (data\pdd\&lt;modelo&gt;.pdd bajo
+    ''' mvarRutaDatos) en Vector_AnguloDivergencia y Vector_ln, con las intensidades escaladas por
+    ''' el factor de potencia (%). Devuelve False si no hay perfil.
+    ''' </summary>
+    Private Function Cargar_Perfil_de_Divergencia(ByVal FactorPotencia As Integer) As Boolean
+        Extraer_Perfil_Divergencia(Abrir_Leer_Fichero(mvarRutaDatos & "\data\pdd\" & cmbModBaliza_DE.Text & ".pdd", True), Vector_AnguloDivergencia, Vector_ln)
+        If IsNothing(Vector_AnguloDivergencia) Or IsNothing(Vector_ln) Then Return False
+
+        'Intensidad que da la baliza al FactorPotencia % de su potencia
+        For K = 0 To Vector_ln.Length - 1
+            Vector_ln(K) = Vector_ln(K) * FactorPotencia / 100
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Simulación dinámica (Es_Dinamica False) o dinámica extendida (Es_Dinamica True) de la boya en
+    ''' el oleaje. Rellena arrResultados con lo que leen btnCalculoDinamico_Click y
+    ''' Mostrar_Avisos_Dinamica. En la extendida rellena Vector_Frecuencia y
+    ''' Vector_AnguloEnFrecuencia y devuelve la disponibilidad (%) a la distancia pedida; con
+    ''' EsCosulta solo la devuelve. En la normal devuelve el ángulo de escora (º).
+    ''' </summary>
+    Private Function SimulacionDinamica(ByVal Calado As Single, ByVal H_max As Single, ByVal H_s As Single, ByVal T_o_avg As Single, ByVal L_o_avg As Single,
+                                        ByVal DesviacionEstandar As Decimal, ByVal AlturaLarguero As Single, ByVal Contrapesos As Single, ByVal Equipamiento As Single, ByVal P_as As Single,
+                                        ByVal P_t As Decimal, ByVal D_f As Decimal, ByVal C_vac As Decimal,
+                                        ByVal G_m As Decimal, ByVal I_b_G As Decimal, ByVal W_vac As Decimal, ByVal DistanciaRequerida As Decimal,
+                                        ByVal VisibilidadDiseno As Single, ByVal UmbralLuminancia As Single, ByVal FactorServicio As Single, ByVal FactorIluminanciaFondo As Single,
+                                        ByVal FactorPotencia As Decimal, ByVal K_i_a As Single, ByVal TensionMaximaCadena As Decimal,
+                                        ByVal Es_Dinamica As Boolean, ByVal MetodoEmpirico As Boolean, ByVal MetodoLagrangiano As Boolean, ByRef arrResultados As String(), ByVal EsCosulta As Boolean) As Decimal
+        ' Calado: profundidad del agua (m). H_max: altura de ola de diseño, 2·Hs (m). H_s: altura
+        ' significante (m). T_o_avg y L_o_avg: periodo medio (s) y longitud de ola en profundidades
+        ' indefinidas (m) del panel de proyecto. AlturaLarguero: longitud de cadena × Wm, el peso de
+        ' la cadena (kg). P_t, Contrapesos, Equipamiento: pesos (kg). P_as: densidad del agua
+        ' (kg/m3). D_f: diámetro del flotador (m). C_vac, G_m, W_vac: centro de carena, centro de
+        ' gravedad y línea de flotación sobre el origen de coordenadas (m). I_b_G: inercia de la boya
+        ' respecto al cdg (kg·m2). DistanciaRequerida y VisibilidadDiseno en millas náuticas.
+        ' FactorPotencia ya escaló Vector_ln en Cargar_Perfil_de_Divergencia.
+        Const g As Double = 9.81
+
+        'Masa de la boya equipada (kg) y volumen que desplaza: V = M / ρ
+        Dim Masa As Double = P_t + Contrapesos + Equipamiento
+        Dim Volumen As Double = Masa / P_as
+        'Radio metacéntrico BM = I_flotación / V, con la flotación circular del flotador: I = π·D⁴/64
+        Dim BM As Double = Math.PI * D_f ^ 4 / 64 / Volumen
+        'Altura metacéntrica GM = KB + BM - KG
+        Dim GM As Double = C_vac + BM - G_m
+        'Inercia respecto al centro de rotación: en G la del cdg; con A estimado, en la flotación,
+        'por Steiner I_A = I_G + M·(W_vac - G_m)². K_i_a suma la inercia del agua arrastrada.
+        Dim Inercia As Double = I_b_G
+        If Not MetodoLagrangiano Then Inercia = I_b_G + Masa * (W_vac - G_m) ^ 2
+        Inercia = K_i_a * Inercia
+        'Periodo propio de balance de la boya: T = 2π·√(I / (M·g·GM))
+        Dim T_boya As Double = 2 * Math.PI * Math.Sqrt(Inercia / (Masa * g * GM))
+
+        'Periodo de ola: empírico a partir de la altura significante (Goda: T = 3,3·Hs^0,63);
+        'correlativo, el periodo medio introducido
+        Dim T_ola As Double = T_o_avg
+        If MetodoEmpirico Then T_ola = 3.3 * H_s ^ 0.63
+        'Longitud en profundidades indefinidas L0 = C·T²: C = g/2π en el empírico; en el
+        'correlativo la del par T_o_avg, L_o_avg introducido
+        Dim C_L0 As Double = L_o_avg / T_o_avg ^ 2
+        If MetodoEmpirico Then C_L0 = g / (2 * Math.PI)
+        'Longitud de ola a la profundidad del calado, dispersión de Fenton y McKee:
+        'L = L0·tanh((2π·d/L0)^(3/4))^(2/3)
+        Dim LongitudOla = Function(T As Double) C_L0 * T ^ 2 * Math.Tanh((2 * Math.PI * Calado / (C_L0 * T ^ 2)) ^ 0.75) ^ (2 / 3)
+        'Escora (º) ante una ola de periodo T: la pendiente máxima de la ola π·H/L amplificada
+        'cerca de la resonancia por 1/|1 - (T_boya/T)²| (oscilador sin amortiguar), hasta 90º
+        Dim Escora = Function(T As Double) Math.Min(90, Math.PI * H_max / LongitudOla(T) / Math.Abs(1 - (T_boya / T) ^ 2) * 180 / Math.PI)
+
+        If Not Es_Dinamica Then
+            ReDim arrResultados(7)
+            arrResultados(0) = mvarCadenasRecursos(410) & Math.Round(T_ola, 2) & " s."
+            arrResultados(1) = mvarCadenasRecursos(425) & Math.Round(T_boya, 2) & " s."
+            arrResultados(2) = "H = " & Math.Round(H_max, 2) & " m."
+            arrResultados(3) = "L = " & Math.Round(LongitudOla(T_ola), 2) & " m."
+            arrResultados(4) = Math.Round(Escora(T_ola), 2) & " º"
+            arrResultados(5) = mvarCadenasRecursos(400) & Math.Round(Escora(T_ola), 2) & " º"
+            arrResultados(6) = Math.Round(T_o_avg, 2)
+            arrResultados(7) = Math.Round(T_boya, 2)
+            Return CDec(Math.Round(Escora(T_ola), 2))
+        End If
+
+        'Periodos barridos: la media ± 3 desviaciones típicas, en pasos de 0,5 s
+        Dim T_min As Double = Math.Max(0.5, Math.Floor((T_ola - 3 * DesviacionEstandar) * 2) / 2)
+        Dim T_max As Double = Math.Ceiling((T_ola + 3 * DesviacionEstandar) * 2) / 2
+        ReDim Vector_Frecuencia(CInt((T_max - T_min) / 0.5))
+        ReDim Vector_AnguloEnFrecuencia(Vector_Frecuencia.Length - 1)
+
+        'Intensidad requerida por la ley de Allard: I = 3,43·10⁶·Et·D²·K^(-D), con D en millas,
+        'Et = umbral de iluminancia × factor de servicio × factor de iluminación de fondo (lux) y
+        'K = 0,05^(1/V) la transmisividad atmosférica por milla para la visibilidad V.
+        Dim Intensidad As Double = 3430000.0 * UmbralLuminancia * FactorServicio * FactorIluminanciaFondo * DistanciaRequerida ^ 2 * (0.05 ^ (1 / VisibilidadDiseno)) ^ (-DistanciaRequerida)
+        'Ángulo límite: el mayor ángulo del perfil en el que la baliza aún da esa intensidad
+        Dim AnguloLimite As Decimal = Calcular_Angulo_Limite(Intensidad)
+        'Disponibilidad (%): probabilidad de los periodos cuya escora no pasa del ángulo límite.
+        'Cada periodo se lleva la probabilidad normal de su tramo de ±0,25 s (los extremos, hasta
+        '±infinito).
+        Dim Disponibilidad As Double = 0
+        Dim AnguloMedio As Double = 0
+        For I = 0 To Vector_Frecuencia.Length - 1
+            Vector_Frecuencia(I) = T_min + 0.5 * I
+            Vector_AnguloEnFrecuencia(I) = Math.Round(Escora(Vector_Frecuencia(I)), 2)
+            Dim F_inf As Double = 0
+            Dim F_sup As Double = 1
+            If I > 0 Then F_inf = Distr_norm_n(Vector_Frecuencia(I) - 0.25D, T_ola, DesviacionEstandar, True)
+            If I < Vector_Frecuencia.Length - 1 Then F_sup = Distr_norm_n(Vector_Frecuencia(I) + 0.25D, T_ola, DesviacionEstandar, True)
+            Dim P As Double = F_sup - F_inf
+            If Vector_AnguloEnFrecuencia(I) <= AnguloLimite Then Disponibilidad = Disponibilidad + P * 100
+            'Escora media: la esperanza de la escora con esa distribución
+            AnguloMedio = AnguloMedio + P * Vector_AnguloEnFrecuencia(I)
+        Next I
+        If EsCosulta Then Return CDec(Math.Round(Disponibilidad, 2))
+
+        Calcular_DistribucionAcumulada(DesviacionEstandar, T_ola)
+        Calcular_Masa_de_probabilidad(DesviacionEstandar, T_ola)
+
+        'Esfuerzo en la cadena de fondeo (kp) para un periodo T: la tensión máxima estática más la
+        'inercia de la boya y de la cadena que sube con la ola, (M + Wcadena)·(H/2)·(2π/T)² / g
+        'Mínimo, medio y máximo: el esfuerzo crece al acortarse el periodo.
+        Dim Ecf = Function(T As Double) TensionMaximaCadena + (Masa + AlturaLarguero) * H_max / 2 * (2 * Math.PI / T) ^ 2 / g
+
+        ReDim arrResultados(16)
+        arrResultados(0) = mvarCadenasRecursos(413) & Math.Round(AnguloMedio, 2) & " º"
+        arrResultados(1) = mvarCadenasRecursos(437) & " " & Math.Round(Intensidad, 2) & " cd"
+        arrResultados(2) = mvarCadenasRecursos(438) & " " & AnguloLimite & " º"
+        arrResultados(3) = mvarCadenasRecursos(439) & Math.Round(Disponibilidad, 2) & " %"
+        arrResultados(4) = Math.Round(T_min, 2)
+        arrResultados(5) = Math.Round(T_ola, 2)
+        arrResultados(6) = Math.Round(T_max, 2)
+        arrResultados(7) = Math.Round(LongitudOla(T_max), 2)
+        arrResultados(8) = Math.Round(H_max, 2)
+        arrResultados(9) = Math.Round(T_o_avg, 2)
+        arrResultados(10) = Math.Round(T_boya, 2)
+        'Mostrar_Avisos_Dinamica divide (11) entre (12) y entre (13) para los límites de rotura
+        'H/L y H/d: van la altura, la longitud de la ola media y la profundidad
+        arrResultados(11) = Math.Round(H_max, 2)
+        arrResultados(12) = Math.Round(LongitudOla(T_ola), 2)
+        arrResultados(13) = Math.Round(Calado, 2)
+        arrResultados(14) = Math.Round(Ecf(T_max), 2)
+        arrResultados(15) = Math.Round(Ecf(T_ola), 2)
+        arrResultados(16) = Math.Round(Ecf(T_min), 2)
+        Return CDec(Math.Round(Disponibilidad, 2))
+    End Function
+
 #End Region
 
     Private Sub btnConfigXdefecto_Click(sender As Object, e As EventArgs) Handles btnConfigXdefecto.Click
@@ -137,7 +282,6 @@ Partial Public Class frmMain
             ' Vectors are cleared before the inputs are checked, so a run that exits early leaves
             ' no vectors from a previous run behind.
             Vector_AnguloDivergencia = Nothing
-            Vector_LnDivergencia = Nothing
             Vector_ln = Nothing
             Vector_Frecuencia = Nothing
             Vector_AnguloEnFrecuencia = Nothing
@@ -445,7 +589,6 @@ Partial Public Class frmMain
             rbnMetodoCorrelativo_DE.Checked = True
             cmbModBaliza_DE.Text = ""
             Vector_AnguloDivergencia = Nothing
-            Vector_LnDivergencia = Nothing
             Vector_ln = Nothing
             Vector_Frecuencia = Nothing
             Vector_AnguloEnFrecuencia = Nothing

@@ -12,6 +12,7 @@ Partial Public Class frmMain
     Private Vector_AnguloDivergencia() As Decimal
     Private Vector_ln() As Decimal
     Private Vector_Frecuencia() As Decimal
+    Private Vector_AnguloEnFrecuencia() As Decimal
     Private Vector_DistribucionAcumulada() As Decimal
     Private Vector_Masa_de_Probabilidad() As Decimal
 
