@@ -1,7 +1,5 @@
 Imports System.Reflection
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Starts the program behind its licence check, as a test must: the default frmMain of the
 ''' current thread (the one the modules use) is created without being shown, the language file is
@@ -10,16 +8,18 @@ Imports System.Reflection
 ''' </summary>
 Public Module Arranque
 
-    <ThreadStatic> Private mvarPrincipal As frmMain
-
+    ''' <summary>
+    ''' A new default frmMain for each test: My.Forms keeps one per thread, and what a test leaves
+    ''' in it must not reach the next.
+    ''' </summary>
     Public Function Principal() As frmMain
-        ' My.Forms keeps one default instance per thread.
-        Dim f As frmMain = My.MyProject.Forms.frmMain
-        If f Is mvarPrincipal Then Return f
+        Global.simcad.My.MyProject.Forms.frmMain = Nothing
+        Dim f As frmMain = Global.simcad.My.MyProject.Forms.frmMain
+        TIPO_LICENCIA = 0
 
         Dim Carpeta As String = Path.Combine(Path.GetTempPath(), "simcad-pruebas-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Path.Combine(Carpeta, "Data", "eqp"))
-        File.WriteAllText(Path.Combine(Carpeta, "Data", "eqp", "equipamiento.eqp"),
+        Directory.CreateDirectory(Path.Combine(Carpeta, "data", "eqp"))
+        File.WriteAllText(Path.Combine(Carpeta, "data", "eqp", "equipamiento.eqp"),
                           "[Luces]" & vbCrLf & "Linterna" & vbTab & "12.5" & vbCrLf & "Radar" & vbTab & "3" & vbCrLf & "Lastre" & vbTab & "0" & vbCrLf)
         f.mvarRutaDatos = Carpeta
         Llamar(f, "Simbolo_Decimal")
@@ -34,7 +34,6 @@ Public Module Arranque
         f.cmbTipoMaterial.DataSource = New List(Of String) From {mvarCadenasRecursos(131) & " 3 Kg/m3", mvarCadenasRecursos(132) & " 7.3 Kg/m3", mvarCadenasRecursos(133) & " 7.8 Kg/m3"}
         f.cmbConfiabilidadT.DataSource = New List(Of String) From {"65 %", "85 %", "99 %"}
         f.cmbConfiabilidadH.DataSource = New List(Of String) From {"0 %", "90 %", "99 %", "100 %"}
-        mvarPrincipal = f
         Return f
     End Function
 

@@ -28,6 +28,33 @@ Namespace My
                 Me("ActualizacionAuto") = Value
             End Set
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("https://license-server.example/api/v1/licenses/validate")>
+        Public ReadOnly Property UrlServidorLicencias() As String
+            Get
+                Return CType(Me("UrlServidorLicencias"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/SIMCAD/")>
+        Public ReadOnly Property UrlActualizaciones() As String
+            Get
+                Return CType(Me("UrlActualizaciones"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.clock.example")>
+        Public ReadOnly Property UrlFechaInternet() As String
+            Get
+                Return CType(Me("UrlFechaInternet"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
