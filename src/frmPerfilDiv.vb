@@ -19,10 +19,8 @@ Public Class frmPerfilDiv
     End Sub
 
     Private Sub BtnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
-        ' Se descarga, así la instancia por defecto se crea de nuevo y Load dibuja el perfil que
-        ' btnPerfil pase la próxima vez.
-        On Error Resume Next
-        Me.Dispose()
+        ' Close y no Dispose: tras Dispose Mono deja deshabilitada la ventana principal; cerrado, el
+        ' diálogo vuelve a pasar por Load y dibuja el perfil que btnPerfil le pase.
         Me.Close()
     End Sub
 End Class

@@ -10,6 +10,8 @@ Public Class DinamicaTests
     ' perfil de divergencia data\pdd\Prueba.pdd escrito por la prueba.
     Public Sub New()
         Dialogos.Responder(Sub() f = Principal())
+        ' Coeficientes por defecto, no los que haya guardados
+        Llamar(f, "btnConfigXdefecto_Click", f.btnConfigXdefecto, EventArgs.Empty)
         Dim Perfil As String = "[Perfil Divergencia]" & vbCrLf
         For Each Fila In {"0 120", "2 110", "4 95", "6 75", "8 55", "10 38", "12 25", "15 14", "20 6", "25 3", "30 1"}
             Perfil &= Fila.Replace(" ", vbTab) & vbCrLf
@@ -72,7 +74,7 @@ Public Class DinamicaTests
         Assert.NotEqual(Disponibilidad, f.lblDisp_DE.Text)
 
         ' btnPerfil abre frmPerfilDiv con los once puntos del perfil
-        Assert.Empty(Dialogos.Responder(Sub() Llamar(f, "btnPerfil_Click", f.btnPerfil, EventArgs.Empty)).Mensajes)
+        Assert.Empty(Dialogos.Responder(Sub() Llamar(f, "btnPerfil_Click", f.btnPerfil, EventArgs.Empty), DialogResult.OK).Mensajes)
         Assert.Equal(11, Global.simcad.My.MyProject.Forms.frmPerfilDiv.ChartPerfil.Series("Series1").Points.Count)
     End Sub
 
