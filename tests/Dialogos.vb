@@ -2,7 +2,7 @@
 ''' Answers the modal dialogs that the program opens while a test runs, and keeps the texts of
 ''' its message boxes. Each dialog takes the next answer: a DialogResult, or a String typed into
 ''' the dialog's text box before it is accepted; with no answers left, a message box gets OK and
-''' any other dialog (input box, file dialog) is accepted as it stands.
+''' an input box or file dialog is accepted by its accept button, any other dialog with OK.
 ''' </summary>
 Public Class Dialogos
 
@@ -19,8 +19,8 @@ Public Class Dialogos
                                        If Texto IsNot Nothing Then
                                            Resultado.Mensajes.Add(Texto.GetValue(Dialogo))
                                            Dialogo.DialogResult = If(Respuesta, DialogResult.OK)
-                                       ElseIf TypeOf Respuesta Is DialogResult Then
-                                           Dialogo.DialogResult = Respuesta
+                                       ElseIf TypeOf Respuesta Is DialogResult OrElse Dialogo.AcceptButton Is Nothing Then
+                                           Dialogo.DialogResult = If(Respuesta, DialogResult.OK)
                                        Else
                                            ' Mono's file dialog takes the name in its one editable combo, not a text box
                                            If Respuesta IsNot Nothing Then Dialogo.Controls.Cast(Of Control)().First(Function(x) TypeOf x Is TextBox OrElse TypeOf x Is ComboBox AndAlso CType(x, ComboBox).DropDownStyle = ComboBoxStyle.DropDown).Text = Respuesta
