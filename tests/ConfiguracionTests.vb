@@ -40,7 +40,8 @@ Public Class ConfiguracionTests
         Dim f = Principal()
         Dim Antes = f.txtP_as.Text
         f.txtP_as.Text = "1027"
-        Llamar(f, "frmMain_FormClosing", f, New FormClosingEventArgs(CloseReason.UserClosing, False))
+        ' El cierre llega por el evento de la ventana
+        Llamar(f, "OnFormClosing", New FormClosingEventArgs(CloseReason.UserClosing, False))
 
         Dim g = Principal()
         Dim Restaurado = g.txtP_as.Text

@@ -6,8 +6,9 @@ Public Class VentanaTests
     <Fact>
     Public Sub Cada_boton_del_menu_lateral_muestra_su_panel_y_queda_marcado()
         Dim f = Principal()
-        Llamar(f, "btnConfiguracion_Click", f.btnConfiguracion, EventArgs.Empty)
-        f.btnFondeo_Click(f.btnFondeo, EventArgs.Empty)
+        ' Click as the user gives it, through the button's event
+        Llamar(f.btnConfiguracion, "OnClick", EventArgs.Empty)
+        Llamar(f.btnFondeo, "OnClick", EventArgs.Empty)
         Assert.Same(f.tabCadenas, f.tabPrincipal.SelectedTab)
         Assert.Equal(Color.White, f.btnFondeo.Style.ForeColor)
         Assert.Equal(ModComun.COLOR_AZUL_TELSAREX, f.btnConfiguracion.Style.ForeColor)
