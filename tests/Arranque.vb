@@ -22,6 +22,11 @@ Public Module Arranque
         File.WriteAllText(Path.Combine(Carpeta, "data", "eqp", "equipamiento.eqp"),
                           "[Luces]" & vbCrLf & "Linterna" & vbTab & "12.5" & vbCrLf & "Radar" & vbTab & "3" & vbCrLf & "Lastre" & vbTab & "0" & vbCrLf)
         f.mvarRutaDatos = Carpeta
+        ' Donde el programa nunca ha corrido, su primera escritura crea el fichero de ajustes y le pide
+        ' a Windows permisos que Mono no da: el mensaje esperaría un Aceptar. Se crea vacío antes.
+        Dim Ajustes As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "Brimetix", "SimCadConfig.io")
+        Directory.CreateDirectory(Path.GetDirectoryName(Ajustes))
+        If Not File.Exists(Ajustes) Then File.WriteAllText(Ajustes, "")
         Llamar(f, "Simbolo_Decimal")
         ReDim mvarCadenasRecursos(0)
         Carga_Fichero_De_Lenguaje(GetSetting_LM("SimCad", "Config", "Leng", "Español"))
