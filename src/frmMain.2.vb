@@ -434,9 +434,9 @@ Partial Public Class frmMain
         Try
             Dim defaultFonts As New List(Of String)
 
-            ' DataSource must be a List(Of String). Otherwise TryCast gives Nothing, Add throws,
-            ' and the combo is left unchanged.
-            defaultFonts = TryCast(cmbIn.DataSource, List(Of String))
+            ' DataSource is a List(Of String); a combo with none yet (no family at the start)
+            ' begins a new list.
+            defaultFonts = If(TryCast(cmbIn.DataSource, List(Of String)), New List(Of String))
             defaultFonts.Add(TextoAdd)
             ' Setting DataSource to Nothing first forces the control to rebind the same list
             ' instance.

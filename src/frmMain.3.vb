@@ -380,6 +380,7 @@ Partial Public Class frmMain
 
             Else
                 mvarImagenCadena = "default.jpg"
+                mvarFichero = mvarRutaDatos & "\data\cfc\default.jpg"
             End If
 
             ' y lo copiamos a la carpeta de la familia actual

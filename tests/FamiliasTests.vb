@@ -155,4 +155,31 @@ Public Class FamiliasTests
         Assert.DoesNotContain("Grado3", CType(f.cmbFamiliaCadenas.DataSource, List(Of String)))
     End Sub
 
+    <Fact>
+    Public Sub La_primera_familia_de_boyas_en_una_carpeta_sin_familias_se_lista_y_recibe_modelos()
+        ' Sin ficheros .cbm el arranque deja el combo sin lista
+        Dim f = Principal()
+        Assert.Null(f.cmbFamiliaBoya.DataSource)
+
+        Dialogos.Responder(Sub() Llamar(f, "vtnCrearFamiliaBoyas_Click", f.btnCrearFamiliaBoyas, EventArgs.Empty), "Primera")
+        Assert.Equal({"Primera"}, CType(f.cmbFamiliaBoya.DataSource, List(Of String)))
+        Assert.Equal("Primera", f.cmbFamiliaBoya.SelectedItem)
+
+        Anyadir_Boya(f, "BP-1", "320", "500", {DialogResult.Cancel})
+        Assert.StartsWith("Primera" & vbTab & "BP-1" & vbTab, File.ReadAllText(Path.Combine(f.mvarRutaDatos, "data", "cfb", "Primera", "Primera.cbm")))
+    End Sub
+
+    <Fact>
+    Public Sub Una_familia_de_cadenas_sin_imagen_elegida_se_lista_con_la_imagen_por_defecto()
+        Dim f = Principal()
+        Arrancar_Con_Familias(f)
+        Imagen(Path.Combine(f.mvarRutaDatos, "data", "cfc", "default.jpg"))
+
+        ' El nombre en el cuadro de entrada; el diálogo de la imagen se cancela
+        Dim Mensajes = Dialogos.Responder(Sub() Llamar(f, "btnCrearFamiliaCadenas_Click", f.btnCrearFamiliaCadenas, EventArgs.Empty), "Grado4", DialogResult.Cancel).Mensajes
+        Assert.DoesNotContain(mvarCadenasRecursos(192), Mensajes)
+        Assert.True(File.Exists(Path.Combine(f.mvarRutaDatos, "data", "cfc", "Grado4", "default.jpg")))
+        Assert.Contains("Grado4", CType(f.cmbFamiliaCadenas.DataSource, List(Of String)))
+    End Sub
+
 End Class
