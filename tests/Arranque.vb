@@ -8,6 +8,9 @@ Imports System.Reflection
 ''' </summary>
 Public Module Arranque
 
+    ''' <summary>The program's settings file (SaveSetting_LM/GetSetting_LM of "SimCad", "Config").</summary>
+    Public ReadOnly Ajustes As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "Brimetix", "SimCadConfig.io")
+
     ''' <summary>
     ''' A new default frmMain for each test: My.Forms keeps one per thread, and what a test leaves
     ''' in it must not reach the next.
@@ -24,7 +27,6 @@ Public Module Arranque
         f.mvarRutaDatos = Carpeta
         ' Donde el programa nunca ha corrido, su primera escritura crea el fichero de ajustes y le pide
         ' a Windows permisos que Mono no da: el mensaje esperaría un Aceptar. Se crea vacío antes.
-        Dim Ajustes As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "Brimetix", "SimCadConfig.io")
         Directory.CreateDirectory(Path.GetDirectoryName(Ajustes))
         If Not File.Exists(Ajustes) Then File.WriteAllText(Ajustes, "")
         Llamar(f, "Simbolo_Decimal")

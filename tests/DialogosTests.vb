@@ -48,8 +48,8 @@ Public Class DialogosTests
     <Fact>
     Public Sub RutaDatos_SeUsaYaYLaLeeElArranque()
         Dim f = Principal()
-        Dim Ajustes As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "Brimetix", "SimCadConfig.io")
-        Dim AjustesAntes() As Byte = If(File.Exists(Ajustes), File.ReadAllBytes(Ajustes), Nothing)
+        ' Principal deja el fichero de ajustes creado
+        Dim AjustesAntes() As Byte = File.ReadAllBytes(Ajustes)
         Dim RutaAntes As String = f.mvarRutaDatos
         Dim Carpeta As String = Path.Combine(Path.GetTempPath(), "simcad-ruta-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Carpeta, "data", "eqp"))
@@ -70,7 +70,7 @@ Public Class DialogosTests
             ' La misma lectura que hace el arranque
             Assert.Equal(Carpeta, GetSetting_LM("SimCad", "Config", "Data", My.Application.Info.DirectoryPath))
         Finally
-            If AjustesAntes Is Nothing Then File.Delete(Ajustes) Else File.WriteAllBytes(Ajustes, AjustesAntes)
+            File.WriteAllBytes(Ajustes, AjustesAntes)
             f.mvarRutaDatos = RutaAntes
         End Try
     End Sub
