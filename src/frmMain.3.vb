@@ -158,7 +158,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' If the search or the load throws, the default buoy picture is loaded from its fixed
             ' path.
-            pboxBoya.BackgroundImage = System.Drawing.Image.FromFile(mvarRutaDatos & "\data\cfb\defaultB.jpg")
+            pboxBoya.BackgroundImage = System.Drawing.Image.FromFile(IO.Path.Combine(mvarRutaDatos, "data", "cfb", "defaultB.jpg"))
             txtImgBoya.Text = "defaultB.jpg"
         End Try
 
@@ -262,7 +262,7 @@ Partial Public Class frmMain
                 pboxCadena.BackgroundImage = System.Drawing.Image.FromFile(mvarRuta & mvarFamiliaCadena & ".jpg")
                 txtImgCadena.Text = mvarFamiliaCadena & ".jpg"
             Else
-                pboxCadena.BackgroundImage = System.Drawing.Image.FromFile(mvarRutaDatos & "\data\cfc\default.jpg")
+                pboxCadena.BackgroundImage = System.Drawing.Image.FromFile(IO.Path.Combine(mvarRutaDatos, "data", "cfc", "default.jpg"))
                 txtImgCadena.Text = "default.jpg"
             End If
             Me.Cursor = Cursors.Default

@@ -177,9 +177,10 @@ Public Class FamiliasTests
 
         ' El nombre en el cuadro de entrada; el diálogo de la imagen se cancela
         Dim Mensajes = Dialogos.Responder(Sub() Llamar(f, "btnCrearFamiliaCadenas_Click", f.btnCrearFamiliaCadenas, EventArgs.Empty), "Grado4", DialogResult.Cancel).Mensajes
-        Assert.DoesNotContain(mvarCadenasRecursos(192), Mensajes)
+        Assert.Empty(Mensajes)
         Assert.True(File.Exists(Path.Combine(f.mvarRutaDatos, "data", "cfc", "Grado4", "default.jpg")))
         Assert.Contains("Grado4", CType(f.cmbFamiliaCadenas.DataSource, List(Of String)))
+        Assert.NotNull(f.pboxCadena.BackgroundImage)
     End Sub
 
 End Class
