@@ -568,6 +568,7 @@ Module ModFunciones
                     If Not SinMensajes Then
                         MsgBox(mvarCadenasRecursos(285))
                     End If
+                    Return False
                 End If
 
                 .txtD.Text = CorrecionDecimal(.txtD.Text)
@@ -578,6 +579,7 @@ Module ModFunciones
                         MsgBox(mvarCadenasRecursos(286))
                     End If
 
+                    Return False
                 End If
 
                 .txtLe.Text = CorrecionDecimal(.txtLe.Text)
@@ -588,6 +590,7 @@ Module ModFunciones
                         MsgBox(mvarCadenasRecursos(287))
                     End If
 
+                    Return False
                 End If
 
                 .txtB.Text = CorrecionDecimal(.txtB.Text)
@@ -598,6 +601,7 @@ Module ModFunciones
                         MsgBox(mvarCadenasRecursos(288))
                     End If
 
+                    Return False
                 End If
 
                 .txtPrecioKiloCadena.Text = CorrecionDecimal(.txtPrecioKiloCadena.Text)
@@ -776,14 +780,18 @@ Module ModFunciones
                 If ComprobarTextoNumero(.txtC_vac.Text) = False Then
                     .btnBoya_Click(.btnBoya, Nothing)
                     .txtC_vac.Focus()
-                    MsgBox(mvarCadenasRecursos(518))
+                    If Not SinMensajes Then
+                        MsgBox(mvarCadenasRecursos(518))
+                    End If
                     Return False
                 End If
 
                 If ComprobarTextoNumero(.txtG_m.Text) = False Then
                     .btnBoya_Click(.btnBoya, Nothing)
                     .txtG_m.Focus()
-                    MsgBox(mvarCadenasRecursos(518))
+                    If Not SinMensajes Then
+                        MsgBox(mvarCadenasRecursos(518))
+                    End If
 
                     Return False
                 End If
@@ -791,7 +799,9 @@ Module ModFunciones
                 If ComprobarTextoNumero(.txtI_b_G.Text) = False Then
                     .btnBoya_Click(.btnBoya, Nothing)
                     .txtI_b_G.Focus()
-                    MsgBox(mvarCadenasRecursos(518))
+                    If Not SinMensajes Then
+                        MsgBox(mvarCadenasRecursos(518))
+                    End If
 
                     Return False
                 End If
@@ -799,7 +809,9 @@ Module ModFunciones
                 If ComprobarTextoNumero(.txtW_vac.Text) = False Then
                     .btnBoya_Click(.btnBoya, Nothing)
                     .txtW_vac.Focus()
-                    MsgBox(mvarCadenasRecursos(518))
+                    If Not SinMensajes Then
+                        MsgBox(mvarCadenasRecursos(518))
+                    End If
 
                     Return False
                 End If
@@ -880,6 +892,7 @@ Module ModFunciones
                         MsgBox(mvarCadenasRecursos(464))
                     End If
 
+                    Return False
                 End If
 
                 Return True
@@ -1028,7 +1041,7 @@ Module ModFunciones
                 Ind = Ind + 1
             End While
 
-            errCarga = Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\Data\")
+            errCarga = errCarga OrElse Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\Data\")
             If errCarga = True Then
                 MsgBox(mvarCadenasRecursos(282))
                 EstanLosFicherosBasicos = False
@@ -1327,6 +1340,8 @@ Module ModFunciones
             Else
                 frmMain.Barra_Menu.Left = 30
             End If
+
+            Return True
 
         Catch ex As Exception
             Return False
@@ -1785,7 +1800,8 @@ Module ModFunciones
                                     If indice > -1 Then
                                         mvarEquipamiento(IndSec).Equipamiento(indice).Selected = True
                                     Else ' Si no lo encuentra lo añadimos específicamente añadido
-                                        Dim Offset As Integer = mvarEquipamiento(IndSec).Equipamiento.Length
+                                        Dim Offset As Integer = 0
+                                        If Not IsNothing(mvarEquipamiento(IndSec).Equipamiento) Then Offset = mvarEquipamiento(IndSec).Equipamiento.Length
                                         ReDim Preserve mvarEquipamiento(IndSec).Equipamiento(Offset)
                                         mvarEquipamiento(IndSec).Equipamiento(Offset).TextoEquip = TextoEq(1)
                                         mvarEquipamiento(IndSec).Equipamiento(Offset).Cantidad = CSng(TextoEq(2))

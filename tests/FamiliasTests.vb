@@ -136,6 +136,10 @@ Public Class FamiliasTests
         Assert.Contains(mvarCadenasRecursos(195) & "1" & vbCrLf & mvarCadenasRecursos(196), Anyadir_Cadena(f, "22", "40000", {DialogResult.No}))
         Assert.Equal(2, f.dgvModelosCadena.RowCount)
 
+        ' Sin diámetro: su mensaje, y la cadena no se añade
+        Assert.Equal({mvarCadenasRecursos(286)}, Anyadir_Cadena(f, "", "40000", {}))
+        Assert.Equal(2, f.dgvModelosCadena.RowCount)
+
         ' Vuelta a la familia: sus cadenas vienen del fichero y la primera llena el panel
         f.cmbFamiliaCadenas.SelectedItem = "Grado2"
         f.cmbFamiliaCadenas.SelectedItem = "Grado3"
