@@ -40,9 +40,12 @@ Module ModPDF
             ' still leads to saving whatever pages were added before it.
             GenerarReport(Dinamica, DinExt)
             '
-            document.Save(RutaIn)
-            ' Close(True) releases the document, so a later report always starts with a new one.
-            document.Close(True)
+            Try
+                document.Save(RutaIn)
+            Finally
+                ' Close(True) releases the document, so a later report always starts with a new one.
+                document.Close(True)
+            End Try
             ModComun.Mi_Sleep(2000)
             ' ----- 
             '
