@@ -17,7 +17,7 @@ Public NotInheritable Class frmAcercaDe
 
             ' Inicializar el título
             If My.Application.Info.Title <> "" Then
-                TituloApp = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
+                TituloApp = My.Application.Info.Title
             Else
                 TituloApp = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
             End If
