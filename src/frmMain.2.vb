@@ -79,9 +79,9 @@ Partial Public Class frmMain
         Try
 
             If mvarCadenasRecursos(0).Contains("English") Then
-                Help.ShowHelpIndex(Me, My.Application.Info.DirectoryPath & "\help\SimcadHelp_ENG.chm")
+                Help.ShowHelp(Me, My.Application.Info.DirectoryPath & "\help\SimcadHelp_ENG.chm", HelpNavigator.Find, "")
             Else
-                Help.ShowHelpIndex(Me, My.Application.Info.DirectoryPath & "\help\SimcadHelp_ES.chm")
+                Help.ShowHelp(Me, My.Application.Info.DirectoryPath & "\help\SimcadHelp_ES.chm", HelpNavigator.Find, "")
 
             End If
         Catch ex As Exception
@@ -318,7 +318,15 @@ Partial Public Class frmMain
         txtCcad.ForeColor = Color.Black
         txtDcmn.ForeColor = Color.Black
         txtDcmx.ForeColor = Color.Black
-        txtPcmn.ForeColor = Color.Black
+        txtEquip.ForeColor = Color.Black
+        txtContr.ForeColor = Color.Black
+        txtM_t.ForeColor = Color.Black
+        txtG_m.ForeColor = Color.Black
+        txtW_vac.ForeColor = Color.Black
+        txtC_vac.ForeColor = Color.Black
+        txtI_b_G.ForeColor = Color.Black
+        txtPesoContr.ForeColor = Color.Black
+        nudNumContr.ForeColor = Color.Black
         txtPam.ForeColor = Color.Black
         txtCmr.ForeColor = Color.Black
         txtCxr.ForeColor = Color.Black
@@ -383,7 +391,9 @@ Partial Public Class frmMain
         ' cleared.
         If Not MantenerGrid Then dgvModelosBoya.Rows.Clear()
 
+        Dim mvarImagenAnterior As System.Drawing.Image = pboxBoya.BackgroundImage
         pboxBoya.BackgroundImage = Nothing
+        If mvarImagenAnterior IsNot Nothing Then mvarImagenAnterior.Dispose()
 
         'EquipamientoBoya
         Procesar_Equipamiento_dFicheroEquipamiento(Abrir_Leer_Fichero(mvarRutaDatos & "\data\eqp\" & "equipamiento.eqp", True))
@@ -473,6 +483,7 @@ Partial Public Class frmMain
         Try
 
             Dim mvarArchivo As String = ""
+            Dim mvarNomFamilia As String = cmbFamiliaBoya.SelectedItem
 
             ' An empty selection deletes nothing.
             If cmbFamiliaBoya.SelectedItem = "" Then
@@ -490,7 +501,7 @@ Partial Public Class frmMain
                     ' file.
                     My.Computer.FileSystem.DeleteDirectory(mvarArchivo, DeleteDirectoryOption.DeleteAllContents)
                     InicializarPanelBoyas()
-                    RemoveAt_Campo_Combo(cmbFamiliaBoya, cmbFamiliaBoya.SelectedIndex)
+                    If cmbFamiliaBoya.SelectedItem = mvarNomFamilia Then RemoveAt_Campo_Combo(cmbFamiliaBoya, cmbFamiliaBoya.SelectedIndex)
                 End If
             Next
 
