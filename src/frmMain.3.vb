@@ -147,7 +147,9 @@ Partial Public Class frmMain
             ' files match, the last one found is the one shown.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, txtImgBoya.Text.Replace(",", "."))
+                Dim mvarImagenAnterior As System.Drawing.Image = pboxBoya.BackgroundImage
                 pboxBoya.BackgroundImage = System.Drawing.Image.FromFile(foundFile)
+                If mvarImagenAnterior IsNot Nothing Then mvarImagenAnterior.Dispose()
                 mvarContador += 1
             Next
             If mvarContador = 0 Then
@@ -337,7 +339,9 @@ Partial Public Class frmMain
         txtTr.Text = ""
         txtTt.Text = ""
         txtImgCadena.Text = ""
+        Dim mvarImagenAnterior As System.Drawing.Image = pboxCadena.BackgroundImage
         pboxCadena.BackgroundImage = Nothing
+        If mvarImagenAnterior IsNot Nothing Then mvarImagenAnterior.Dispose()
         If MantenerGrid = False Then
             dgvModelosCadena.Rows.Clear()
         End If
@@ -409,15 +413,15 @@ Partial Public Class frmMain
             mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, mvarFamiliaCadena & ".cfc")
                 mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar)).ToString()
                 If MsgBox(mvarCadenasRecursos(193) & vbNewLine & mvarRuta & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    RemoveAt_Campo_Combo(cmbFamiliaCadenas, cmbFamiliaCadenas.SelectedIndex)
+                    If cmbFamiliaCadenas.SelectedItem = mvarFamiliaCadena Then RemoveAt_Campo_Combo(cmbFamiliaCadenas, cmbFamiliaCadenas.SelectedIndex)
                     InicializarPanelCadenas(False)
                     ' Changing the selection raises SelectedIndexChanged, which reloads the grid
                     ' for the first family.
-                    cmbFamiliaCadenas.SelectedIndex = 0
+                    If cmbFamiliaCadenas.Items.Count > 0 Then cmbFamiliaCadenas.SelectedIndex = 0
                     ' Only the .cfc file and the family picture are deleted; the folder and any
                     ' model pictures remain.
                     My.Computer.FileSystem.DeleteFile(mvarRuta & "\" & mvarFamiliaCadena & ".cfc")
-                    My.Computer.FileSystem.DeleteFile(mvarRuta & "\" & mvarFamiliaCadena & ".jpg")
+                    If My.Computer.FileSystem.FileExists(mvarRuta & "\" & mvarFamiliaCadena & ".jpg") Then My.Computer.FileSystem.DeleteFile(mvarRuta & "\" & mvarFamiliaCadena & ".jpg")
                 End If
             Next
         Catch ex As Exception

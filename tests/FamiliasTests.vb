@@ -185,6 +185,12 @@ Public Class FamiliasTests
         Assert.True(File.Exists(Path.Combine(f.mvarRutaDatos, "data", "cfc", "Grado4", "default.jpg")))
         Assert.Contains("Grado4", CType(f.cmbFamiliaCadenas.DataSource, List(Of String)))
         Assert.NotNull(f.pboxCadena.BackgroundImage)
+
+        ' Sin imagen con su nombre, y única familia en el combo, se elimina sin error (Sí)
+        f.cmbFamiliaCadenas.DataSource = New List(Of String) From {"Grado4"}
+        f.cmbFamiliaCadenas.SelectedIndex = 0
+        Assert.DoesNotContain(mvarCadenasRecursos(194), Dialogos.Responder(Sub() Llamar(f, "btnEliminarFamiliaCadena_Click", f.btnEliminarFamiliaCadena, EventArgs.Empty), DialogResult.Yes).Mensajes)
+        Assert.False(File.Exists(Path.Combine(f.mvarRutaDatos, "data", "cfc", "Grado4", "Grado4.cfc")))
     End Sub
 
 End Class
