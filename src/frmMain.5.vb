@@ -383,7 +383,7 @@ Partial Public Class frmMain
             Decimal_TensionMaximaCadena = Tc_TensionMaximaCadena()
 
             'Punto alto del linterón respecto a la cadena
-            Single_AlturaLarguero = CSng(txtLongitudCadena.Text) * CSng(txtWm.Text)
+            Single_AlturaLarguero = CSng(CorrecionDecimal(txtLongitudCadena.Text)) * CSng(CorrecionDecimal(txtWm.Text))
 
             'Desviación típica de la oscilación
             double_dev_est = CSng(CorrecionDecimal(txtDesviacionTipica.Text))
