@@ -60,7 +60,7 @@ Partial Public Class frmMain
 
     End Sub
     Private Sub frmMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        ' Any exception from the simulation is caught here and no message is shown.
+        ' Any exception from the simulation is caught here and its message is shown.
         Try
             ' F5 is ignored until the simulation panel is enabled, which Inicializar and mnuNuevo
             ' both turn off. Passing Nothing means btnSimular_Click receives no sender or event
@@ -70,7 +70,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "SIMCAD")
         End Try
 
     End Sub
@@ -257,9 +257,9 @@ Partial Public Class frmMain
 
     Private Sub mnuSalir_Click(sender As Object, e As EventArgs) Handles mnuSalir.Click
         Try
-            ' The catch block repeats the same pair of calls, so the application still tries to
-            ' exit if the first attempt throws.
-            Me.Dispose()
+            ' The catch block disposes the form and calls Exit again, so the application still
+            ' tries to exit if the first attempt throws.
+            Me.Close()
             Application.Exit()
         Catch ex As Exception
             Me.Dispose()
@@ -381,9 +381,9 @@ Partial Public Class frmMain
             Dim SimulacionFichero As String = ""
             If ofdAbrirFichero.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 SimulacionFichero = ofdAbrirFichero.FileName
-                ' Only a path containing the lowercase text ".msm" gets past this check. The file
+                ' Only a path containing the text ".msm", in any case, gets past this check. The file
                 ' is then read whole and passed to Procesar_Simulacion_dFichero.
-                If Not SimulacionFichero.Contains(".msm") Then
+                If SimulacionFichero.IndexOf(".msm", StringComparison.OrdinalIgnoreCase) < 0 Then
                     MsgBox(mvarCadenasRecursos(163), MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If

@@ -93,6 +93,11 @@ Public Class AbrirProyectoTests
 
         Assert.Contains(mvarCadenasRecursos(163), Mensajes)
         Assert.Equal("Sin abrir", f.txtUbicacion.Text)
+
+        ' La extensión en mayúsculas sí se abre
+        File.Move(Fichero, Path.Combine(f.mvarRutaDatos, "VIGO.MSM"))
+        Abrir(f, Path.Combine(f.mvarRutaDatos, "VIGO.MSM"))
+        Assert.Equal("Bocana Vigo", f.txtUbicacion.Text)
     End Sub
 
 End Class
