@@ -442,19 +442,19 @@ Partial Public Class frmMain
 
     Private Sub Add_Campo_Combo(ByRef cmbIn As SfComboBox, TextoAdd As String)
         Try
-            Dim defaultFonts As New List(Of String)
+            Dim mvarLista As List(Of String)
 
             ' DataSource is a List(Of String); a combo with none yet (no family at the start)
             ' begins a new list.
-            defaultFonts = If(TryCast(cmbIn.DataSource, List(Of String)), New List(Of String))
-            defaultFonts.Add(TextoAdd)
+            mvarLista = If(TryCast(cmbIn.DataSource, List(Of String)), New List(Of String))
+            mvarLista.Add(TextoAdd)
             ' Setting DataSource to Nothing first forces the control to rebind the same list
             ' instance.
             cmbIn.DataSource = Nothing
-            cmbIn.DataSource = defaultFonts
+            cmbIn.DataSource = mvarLista
             cmbIn.Refresh()
             ' The newly appended entry is selected.
-            cmbIn.SelectedIndex = defaultFonts.Count() - 1
+            cmbIn.SelectedIndex = mvarLista.Count() - 1
 
         Catch ex As Exception
 
@@ -463,12 +463,12 @@ Partial Public Class frmMain
 
     Private Sub RemoveAt_Campo_Combo(ByRef cmbIn As SfComboBox, Index As Integer)
         Try
-            Dim defaultFonts As New List(Of String)
+            Dim mvarLista As List(Of String)
 
-            defaultFonts = TryCast(cmbIn.DataSource, List(Of String))
-            defaultFonts.RemoveAt(Index)
+            mvarLista = TryCast(cmbIn.DataSource, List(Of String))
+            mvarLista.RemoveAt(Index)
             cmbIn.DataSource = Nothing
-            cmbIn.DataSource = defaultFonts
+            cmbIn.DataSource = mvarLista
             cmbIn.Refresh()
             ' Selection moves to the first entry. If the list is now empty, this throws and the
             ' error is ignored.
