@@ -404,7 +404,7 @@ Partial Public Class frmMain
     ''' Creating a family requires a non-empty name that is not used by any .cbm file under the data
     ''' root. It creates data\cfb\&lt;name&gt;\&lt;name&gt;.cbm as an empty file.
     ''' </summary>
-    Private Sub vtnCrearFamiliaBoyas_Click(sender As Object, e As EventArgs) Handles btnCrearFamiliaBoyas.Click
+    Private Sub btnCrearFamiliaBoyas_Click(sender As Object, e As EventArgs) Handles btnCrearFamiliaBoyas.Click
 
         Try
 

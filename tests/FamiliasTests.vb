@@ -59,7 +59,7 @@ Public Class FamiliasTests
         Dim f = Principal()
         Arrancar_Con_Familias(f)
 
-        Dialogos.Responder(Sub() Llamar(f, "vtnCrearFamiliaBoyas_Click", f.btnCrearFamiliaBoyas, EventArgs.Empty), "Puerto")
+        Dialogos.Responder(Sub() Llamar(f, "btnCrearFamiliaBoyas_Click", f.btnCrearFamiliaBoyas, EventArgs.Empty), "Puerto")
         Dim Carpeta = Path.Combine(f.mvarRutaDatos, "data", "cfb", "Puerto")
         Assert.True(File.Exists(Path.Combine(Carpeta, "Puerto.cbm")))
         Assert.Equal("Puerto", f.cmbFamiliaBoya.SelectedItem)
@@ -165,7 +165,7 @@ Public Class FamiliasTests
         Dim f = Principal()
         Assert.Null(f.cmbFamiliaBoya.DataSource)
 
-        Dialogos.Responder(Sub() Llamar(f, "vtnCrearFamiliaBoyas_Click", f.btnCrearFamiliaBoyas, EventArgs.Empty), "Primera")
+        Dialogos.Responder(Sub() Llamar(f, "btnCrearFamiliaBoyas_Click", f.btnCrearFamiliaBoyas, EventArgs.Empty), "Primera")
         Assert.Equal({"Primera"}, CType(f.cmbFamiliaBoya.DataSource, List(Of String)))
         Assert.Equal("Primera", f.cmbFamiliaBoya.SelectedItem)
 
