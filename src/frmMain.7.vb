@@ -78,8 +78,8 @@ Partial Public Class frmMain
                 Exit Sub
             End If
 
-            Dim ZmaQconparar() As Decimal = Nothing
-            Dim Rap() As Decimal = Nothing
+            Dim AnguloDivergencia() As Decimal = Nothing
+            Dim LnDivergencia() As Decimal = Nothing
             Dim Contenido As String
 
             ' For example, model "M1" reads mvarRutaDatos & "\data\pdd\M1.pdd".
@@ -90,14 +90,14 @@ Partial Public Class frmMain
             End If
 
 
-            Extraer_Perfil_Divergencia(Contenido, ZmaQconparar, Rap)
-            If IsNothing(ZmaQconparar) Or IsNothing(Rap) Then
+            Extraer_Perfil_Divergencia(Contenido, AnguloDivergencia, LnDivergencia)
+            If IsNothing(AnguloDivergencia) Or IsNothing(LnDivergencia) Then
                 MsgBox(mvarCadenasRecursos(471), MsgBoxStyle.Information)
             Else
                 ' Both vectors are set before ShowDialog. The call blocks until the dialog is
                 ' closed.
-                frmPerfilDiv.mvarGraficar_PerfilDiv_Vector_AnguloDivergencia = ZmaQconparar
-                frmPerfilDiv.mvarGraficar_PerfilDiv_Vector_LnDivergencia = Rap
+                frmPerfilDiv.mvarGraficar_PerfilDiv_Vector_AnguloDivergencia = AnguloDivergencia
+                frmPerfilDiv.mvarGraficar_PerfilDiv_Vector_LnDivergencia = LnDivergencia
 
                 frmPerfilDiv.ShowDialog()
             End If
