@@ -81,9 +81,9 @@ Module ModPDF
         Try
             '----- Pie -----------
             ' 'n / total'  a la derecha
-            Dim frenchText2 As String = ContadorPags & " / " & TotalPags
-            Dim frenchText2Font As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.TimesRoman, 11)
-            Dim pdfTextElement As New Syncfusion.Pdf.Graphics.PdfTextElement(frenchText2, frenchText2Font)
+            Dim TextoPie As String = ContadorPags & " / " & TotalPags
+            Dim FuentePie As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.TimesRoman, 11)
+            Dim pdfTextElement As New Syncfusion.Pdf.Graphics.PdfTextElement(TextoPie, FuentePie)
 
             pdfTextElement.Brush = Syncfusion.Pdf.Graphics.PdfBrushes.Black
             ' The x position is measured from page.Size, so the number stays 80 points in from the
@@ -721,14 +721,14 @@ Module ModPDF
 
         Try
             '----- Normales ----------- 
-            Dim frenchStrFont As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.Helvetica, 9, Syncfusion.Pdf.Graphics.PdfFontStyle.Bold)
+            Dim Fuente As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.Helvetica, 9, Syncfusion.Pdf.Graphics.PdfFontStyle.Bold)
             g.DrawRectangle(New Syncfusion.Pdf.Graphics.PdfPen(New Syncfusion.Pdf.Graphics.PdfColor(0, 0, 0), 1), New Syncfusion.Pdf.Graphics.PdfSolidBrush(New Syncfusion.Pdf.Graphics.PdfColor(91, 141, 226)), RectanguloIn)
 
             ' An omitted RectangleF arrives as all zeros; in that case the text is centred in the
             ' box itself.
             If RectanguloTextoIn = New RectangleF(0, 0, 0, 0) Then RectanguloTextoIn = RectanguloIn
             Dim _textEle As Syncfusion.Pdf.Graphics.PdfTextElement = New Syncfusion.Pdf.Graphics.PdfTextElement(TextoIn) With {
-                    .Font = frenchStrFont,
+                    .Font = Fuente,
                     .Brush = New Syncfusion.Pdf.Graphics.PdfSolidBrush(New Syncfusion.Pdf.Graphics.PdfColor(255, 255, 255)),
                     .StringFormat = formatStr
                 }
@@ -749,7 +749,7 @@ Module ModPDF
 
         Try
             '----- Normales ----------- 
-            Dim frenchStrFont As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.TimesRoman, 9, Syncfusion.Pdf.Graphics.PdfFontStyle.Regular)
+            Dim Fuente As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.TimesRoman, 9, Syncfusion.Pdf.Graphics.PdfFontStyle.Regular)
 
             If MarcoVisible Then
                 g.DrawRectangle(New Syncfusion.Pdf.Graphics.PdfPen(New Syncfusion.Pdf.Graphics.PdfColor(0, 0, 0), 1), New Syncfusion.Pdf.Graphics.PdfSolidBrush(New Syncfusion.Pdf.Graphics.PdfColor(255, 255, 255)), RectanguloIn)
@@ -761,7 +761,7 @@ Module ModPDF
             Dim RectanguloMargen As System.Drawing.RectangleF = New System.Drawing.RectangleF(RectanguloIn.Left + 7, RectanguloIn.Top + 7, RectanguloIn.Width - 5, RectanguloIn.Height - 5)
             If Not RepartirTextos Then
                 Dim _textEle As Syncfusion.Pdf.Graphics.PdfTextElement = New Syncfusion.Pdf.Graphics.PdfTextElement(TextoIn) With {
-                        .Font = frenchStrFont,
+                        .Font = Fuente,
                         .Brush = New Syncfusion.Pdf.Graphics.PdfSolidBrush(New Syncfusion.Pdf.Graphics.PdfColor(0, 0, 0)),
                         .StringFormat = formatStrLeft
                     }
@@ -774,7 +774,7 @@ Module ModPDF
                 For i = 0 To Textos.Length - 1
                     Dim RectanguloMargen_New As System.Drawing.RectangleF = New System.Drawing.RectangleF(RectanguloIn.Left + 7, Y, RectanguloIn.Width - 5, RectanguloIn.Height - 5)
                     Dim _textEle As Syncfusion.Pdf.Graphics.PdfTextElement = New Syncfusion.Pdf.Graphics.PdfTextElement(Textos(i)) With {
-                            .Font = frenchStrFont,
+                            .Font = Fuente,
                             .Brush = New Syncfusion.Pdf.Graphics.PdfSolidBrush(New Syncfusion.Pdf.Graphics.PdfColor(0, 0, 0)),
                             .StringFormat = formatStrLeft
                         }
@@ -800,7 +800,7 @@ Module ModPDF
 
         Try
             '----- Normales ----------- 
-            Dim frenchStrFont As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.TimesRoman, 9, Syncfusion.Pdf.Graphics.PdfFontStyle.Bold)
+            Dim Fuente As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.TimesRoman, 9, Syncfusion.Pdf.Graphics.PdfFontStyle.Bold)
 
 
             If MarcoVisible Then
@@ -811,7 +811,7 @@ Module ModPDF
             Dim RectanguloMargen As System.Drawing.RectangleF = New System.Drawing.RectangleF(RectanguloIn.Left, RectanguloIn.Top + 5, RectanguloIn.Width - 5, RectanguloIn.Height - 5)
             If Not RepartirTextos Then
                 Dim _textEle As Syncfusion.Pdf.Graphics.PdfTextElement = New Syncfusion.Pdf.Graphics.PdfTextElement(TextoIn) With {
-                        .Font = frenchStrFont,
+                        .Font = Fuente,
                         .Brush = New Syncfusion.Pdf.Graphics.PdfSolidBrush(New Syncfusion.Pdf.Graphics.PdfColor(0, 0, 0)),
                         .StringFormat = formatStrLeft
                     }
@@ -824,7 +824,7 @@ Module ModPDF
                 For i = 0 To Textos.Length - 1
                     Dim RectanguloMargen_New As System.Drawing.RectangleF = New System.Drawing.RectangleF(RectanguloIn.Left + 7, Y, RectanguloIn.Width - 5, RectanguloIn.Height - 5)
                     Dim _textEle As Syncfusion.Pdf.Graphics.PdfTextElement = New Syncfusion.Pdf.Graphics.PdfTextElement(Textos(i)) With {
-                            .Font = frenchStrFont,
+                            .Font = Fuente,
                             .Brush = New Syncfusion.Pdf.Graphics.PdfSolidBrush(New Syncfusion.Pdf.Graphics.PdfColor(0, 0, 0)),
                             .StringFormat = formatStrLeft
                         }
@@ -847,9 +847,9 @@ Module ModPDF
     Private Sub Cabecera_Pagina(ByRef g As Syncfusion.Pdf.Graphics.PdfGraphics, Texto_Titulo As String)
         Try
             '----- Cabecera -----------
-            Dim frenchStrFont As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.Helvetica, 15, Syncfusion.Pdf.Graphics.PdfFontStyle.Underline)
+            Dim Fuente As Syncfusion.Pdf.Graphics.PdfFont = New Syncfusion.Pdf.Graphics.PdfStandardFont(Syncfusion.Pdf.Graphics.PdfFontFamily.Helvetica, 15, Syncfusion.Pdf.Graphics.PdfFontStyle.Underline)
             Dim _textEle As Syncfusion.Pdf.Graphics.PdfTextElement = New Syncfusion.Pdf.Graphics.PdfTextElement(Texto_Titulo) With {
-                .Font = frenchStrFont,
+                .Font = Fuente,
                 .Brush = New Syncfusion.Pdf.Graphics.PdfSolidBrush(New Syncfusion.Pdf.Graphics.PdfColor(0, 0, 0)),
                 .StringFormat = formatStr
             }
