@@ -493,7 +493,7 @@ Partial Public Class frmMain
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, cmbFamiliaBoya.SelectedItem & ".cbm")
                 ' Unlike the load path, this has no trailing backslash, because it names the
                 ' family folder itself.
-                mvarArchivo = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar)).ToString()
+                mvarArchivo = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar))
 
                 If MsgBox(mvarCadenasRecursos(175) & vbCrLf & mvarArchivo & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 

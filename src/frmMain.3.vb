@@ -65,7 +65,7 @@ Partial Public Class frmMain
                 mvarFichero = ofdAbrirFichero.FileName
                 ' Only the file name is stored. The file itself is copied into the family folder
                 ' below, so the row refers to it by name.
-                mvarImagenBoya = mvarFichero.Substring(mvarFichero.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString()
+                mvarImagenBoya = mvarFichero.Substring(mvarFichero.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
             Else
                 ' On cancel, mvarFichero stays empty, so the existence check below copies nothing
                 ' and the row just names the default picture.
@@ -215,7 +215,7 @@ Partial Public Class frmMain
             ' found becomes the current folder.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, mvarFamiliaCadena & ".cfc")
-                mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString()
+                mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
                 mvarRutaActualFamiliaCadenas = mvarRuta
                 mvarContador += 1
             Next
@@ -380,7 +380,7 @@ Partial Public Class frmMain
 
             If (ofdAbrirFichero.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
                 mvarFichero = ofdAbrirFichero.FileName
-                mvarImagenCadena = mvarFichero.Substring(mvarFichero.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString()
+                mvarImagenCadena = mvarFichero.Substring(mvarFichero.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
             Else
                 mvarImagenCadena = "default.jpg"
@@ -411,7 +411,7 @@ Partial Public Class frmMain
             ' confirmation per folder.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, mvarFamiliaCadena & ".cfc")
-                mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar)).ToString()
+                mvarRuta = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 If MsgBox(mvarCadenasRecursos(193) & vbNewLine & mvarRuta & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     If cmbFamiliaCadenas.SelectedItem = mvarFamiliaCadena Then RemoveAt_Campo_Combo(cmbFamiliaCadenas, cmbFamiliaCadenas.SelectedIndex)
                     InicializarPanelCadenas(False)
