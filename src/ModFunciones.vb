@@ -1074,7 +1074,7 @@ Module ModFunciones
                     ' Each cell is followed by a tab, the last one included, and CRLF ends the
                     ' row. A Nothing cell adds no text but keeps its tab, so the columns stay
                     ' aligned.
-                    mvarDatos = mvarDatos & frmMain.dgvModelosBoya.Rows(Ind).Cells(Ind2).Value & Chr(9)
+                    mvarDatos = mvarDatos & frmMain.dgvModelosBoya.Rows(Ind).Cells(Ind2).Value & vbTab
                 Next Ind2
                 mvarDatos = mvarDatos & vbCrLf
             Next Ind
@@ -1118,7 +1118,7 @@ Module ModFunciones
                 For Ind2 = 0 To frmMain.dgvModelosCadena.Columns.Count - 1
                     ' Same layout as the buoy export: a tab after every cell and CRLF after each
                     ' row.
-                    mvarDatos = mvarDatos & frmMain.dgvModelosCadena.Rows(Ind).Cells(Ind2).Value & Chr(9)
+                    mvarDatos = mvarDatos & frmMain.dgvModelosCadena.Rows(Ind).Cells(Ind2).Value & vbTab
                 Next Ind2
                 mvarDatos = mvarDatos & vbCrLf
             Next Ind
@@ -1212,7 +1212,7 @@ Module ModFunciones
                 ' with no trailing tab. For example, cells "A","B","C" build "A<TAB>B<TAB>", which
                 ' matches NewFila "A<TAB>B".
                 For Ind2 = 0 To frmMain.dgvModelosBoya.Columns.Count - 2
-                    Fila = Fila & frmMain.dgvModelosBoya.Rows(Ind).Cells(Ind2).Value & Chr(9)
+                    Fila = Fila & frmMain.dgvModelosBoya.Rows(Ind).Cells(Ind2).Value & vbTab
                 Next Ind2
                 If Fila = NewFila & vbTab Then
                     ' The row number is 1-based, so that 0 can mean not found.
@@ -1243,7 +1243,7 @@ Module ModFunciones
                 ' Unlike the buoy check, every column takes part here, so NewFila must carry all
                 ' the cells.
                 For ind2 = 0 To frmMain.dgvModelosCadena.Columns.Count - 1
-                    Fila = Fila & frmMain.dgvModelosCadena.Rows(ind).Cells(ind2).Value & Chr(9)
+                    Fila = Fila & frmMain.dgvModelosCadena.Rows(ind).Cells(ind2).Value & vbTab
                 Next ind2
                 If Fila = NewFila & vbTab Then
                     Return ind + 1
@@ -1311,7 +1311,7 @@ Module ModFunciones
             ' Each line is "id<TAB>text". Lines without a tab are skipped, including the empty
             ' line after a final CRLF.
             For i As Integer = 0 To Partes.Length - 1 ' Para cada Codigo de Identificador
-                datos = Split(Partes(i), Chr(9))
+                datos = Split(Partes(i), vbTab)
                 If datos.Length > 1 Then
 
                     ' Ids must rise through the file. A line whose id is not greater than the last
