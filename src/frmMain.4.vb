@@ -258,10 +258,10 @@ Partial Public Class frmMain
         ' through unchanged. Setting SuppressKeyPress also stops KeyPress, so the decimal swap
         ' below only sees allowed keys.
         If e.Modifiers = 0 Then
-            ' 48–57 are the top-row digits and 96–105 are the numeric keypad digits. The minus key
-            ' is not listed, so negative values cannot be typed into these fields.
+            ' Top-row and numeric keypad digits pass. The minus key is not listed, so negative
+            ' values cannot be typed into these fields.
             If Not e.KeyCode = Keys.Back And
-               Not ((e.KeyCode >= 48 And e.KeyCode <= 57) Or (e.KeyCode >= 96 And e.KeyCode <= 105) Or
+               Not ((e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9) Or (e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9) Or
                     e.KeyCode = Keys.Oemcomma Or
                     e.KeyCode = Keys.OemPeriod Or
                     e.KeyCode = Keys.Decimal Or
