@@ -486,11 +486,11 @@ Partial Public Class frmMain
             Dim mvarNomFamilia As String = cmbFamiliaBoya.SelectedItem
 
             ' An empty selection deletes nothing.
-            If cmbFamiliaBoya.SelectedItem = "" Then
+            If mvarNomFamilia = "" Then
                 Exit Sub
             End If
 
-            For Each foundFile As String In My.Computer.FileSystem.GetFiles(mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, cmbFamiliaBoya.SelectedItem & ".cbm")
+            For Each foundFile As String In My.Computer.FileSystem.GetFiles(mvarRutaDatos, FileIO.SearchOption.SearchAllSubDirectories, mvarNomFamilia & ".cbm")
                 ' Unlike the load path, this has no trailing backslash, because it names the
                 ' family folder itself.
                 mvarArchivo = foundFile.Substring(0, foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar))
