@@ -606,7 +606,7 @@ Module Mod_Calculos
                 mvarCorrecta_Verificacion_CargaRotura = True
             End If
 
-            If (mvarLongitud_Cadena * H_CaladoMaximo()) < 1.3 Then
+            If (mvarLongitud_Cadena / H_CaladoMaximo()) < 1.3 Then
                 mvarAdvertencias += vbCrLf & mvarCadenasRecursos(243)
                 frmMain.mvarNumAdvertenciasSimulacion += 1
                 MostrarImagenSimulacion(1) 'El caso a mostrar siempre es el 1

@@ -106,7 +106,8 @@ Public Class SimulacionTests
         ' 15 < 25 (mínima) y (15 + 1)/13,5 + 0,1 = 1,29 < raíz(3,6512) = 1,91: cadena corta
         ' Ft + Wm'·Hmax = 273,7 no es menor que 2·1000/9,81/10 = 20,4: carga de rotura
         ' Reserva = (1030 - (15·10·0,868 + 2000 - 100 + 100)) / 1030·100 = -106,8 %: nula o negativa
-        For Each Aviso In {235, 236, 239, 241}
+        ' 15 / 13,5 = 1,11 < 1,3: muy corta para el calado máximo
+        For Each Aviso In {235, 236, 239, 241, 243}
             Assert.Contains(mvarCadenasRecursos(Aviso), f.txtAdvertencias.Text)
         Next
         Assert.Equal(4, f.mvarOpcionDeSimulacion)
